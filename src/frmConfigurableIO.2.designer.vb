@@ -1,0 +1,56 @@
+Partial Class frmConfigurableIO
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents IO21 As System.Windows.Forms.Panel
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents IO20 As System.Windows.Forms.Panel
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents IO19 As System.Windows.Forms.Panel
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents IO18 As System.Windows.Forms.Panel
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents IO17 As System.Windows.Forms.Panel
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents IO32 As System.Windows.Forms.Panel
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents IO31 As System.Windows.Forms.Panel
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents IO30 As System.Windows.Forms.Panel
+    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents IO29 As System.Windows.Forms.Panel
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents IO28 As System.Windows.Forms.Panel
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents IO27 As System.Windows.Forms.Panel
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents IO26 As System.Windows.Forms.Panel
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents IO25 As System.Windows.Forms.Panel
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents IOTimer As System.Windows.Forms.Timer
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents IOBOOT1 As CheckBox
+    Friend WithEvents IOBOOT2 As CheckBox
+    Friend WithEvents IOBOOT3 As CheckBox
+    Friend WithEvents IOBOOT4 As CheckBox
+    Friend WithEvents IOBOOT5 As CheckBox
+    Friend WithEvents IOBOOT6 As CheckBox
+    Friend WithEvents IOBOOT7 As CheckBox
+    Friend WithEvents IOBOOT8 As CheckBox
+    Friend WithEvents IOBOOT9 As CheckBox
+    Friend WithEvents IOBOOT10 As CheckBox
+End Class

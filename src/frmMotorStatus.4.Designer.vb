@@ -1,0 +1,55 @@
+Partial Class frmMotorStatus
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents INPPolHighZ As System.Windows.Forms.RadioButton
+    Friend WithEvents INPPolLowZ As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents INPPolHighU As System.Windows.Forms.RadioButton
+    Friend WithEvents INPPolLowU As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents ERCPolHighX As System.Windows.Forms.RadioButton
+    Friend WithEvents ERCPolLowX As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents ERCPolHighY As System.Windows.Forms.RadioButton
+    Friend WithEvents ERCPolLowY As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents ERCPolHighZ As System.Windows.Forms.RadioButton
+    Friend WithEvents ERCPolLowZ As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents ERCPolHighU As System.Windows.Forms.RadioButton
+    Friend WithEvents ERCPolLowU As System.Windows.Forms.RadioButton
+    Friend WithEvents ExternalStart As System.Windows.Forms.Panel
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents EmergencyStop As System.Windows.Forms.Panel
+    Friend WithEvents ERCPXCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents EnableINPX As System.Windows.Forms.CheckBox
+    Friend WithEvents Line1 As System.Windows.Forms.Button
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents ERCPYCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ERCPZCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ERCPUCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents ERCDXCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ERCDYCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ERCDZCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ERCDUCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents txtMSTX As System.Windows.Forms.TextBox
+    Friend WithEvents txtMSTY As System.Windows.Forms.TextBox
+    Friend WithEvents txtMSTZ As System.Windows.Forms.TextBox
+    Friend WithEvents txtMSTU As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents btnClearX As System.Windows.Forms.Button
+    Friend WithEvents btnClearY As System.Windows.Forms.Button
+    Friend WithEvents btnClearZ As System.Windows.Forms.Button
+    Friend WithEvents btnClearU As System.Windows.Forms.Button
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents EnableINPY As System.Windows.Forms.CheckBox
+    Friend WithEvents EnableINPZ As System.Windows.Forms.CheckBox
+    Friend WithEvents EnableINPU As System.Windows.Forms.CheckBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents EnableERCX As System.Windows.Forms.ComboBox
+    Friend WithEvents EnableERCY As System.Windows.Forms.ComboBox
+    Friend WithEvents EnableERCZ As System.Windows.Forms.ComboBox
+End Class
