@@ -912,4 +912,20 @@ err_IOTimer:
         SendReceiveCommander("IOBOOT=" & Str(pm))
     End Sub
 
+
+    ''' <summary>
+    ''' Sets each power-on check box from its bit of IOBOOT (bit n-1 for line n), as IOTimer_Tick
+    ''' does for the line indicators.
+    ''' </summary>
+    Private Sub IOBOOT()
+        Dim pm As Long
+        Dim boxes() As CheckBox = {IOBOOT1, IOBOOT2, IOBOOT3, IOBOOT4, IOBOOT5, IOBOOT6, IOBOOT7, IOBOOT8,
+            IOBOOT9, IOBOOT10, IOBOOT11, IOBOOT12, IOBOOT13, IOBOOT14, IOBOOT15, IOBOOT16,
+            IOBOOT17, IOBOOT18, IOBOOT19, IOBOOT20, IOBOOT21, IOBOOT22, IOBOOT23, IOBOOT24,
+            IOBOOT25, IOBOOT26, IOBOOT27, IOBOOT28, IOBOOT29, IOBOOT30, IOBOOT31, IOBOOT32}
+        pm = SendReceiveCommander("IOBOOT")
+        For i As Integer = 0 To 31
+            boxes(i).Checked = BitAND(pm, 1L << i) <> 0
+        Next
+    End Sub
 End Class

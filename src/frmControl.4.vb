@@ -332,4 +332,82 @@ Partial Public Class frmControl
     End Sub
 #End Region
 
+
+#Region "Status refresh and stops"
+    ''' <summary>
+    ''' Chooses the speed-change mode from the axis's high speed (its own, else the global one), in
+    ''' the steps the test window uses, when the automatic setting is checked.
+    ''' </summary>
+    Public Sub SetSSPDM(ByVal axis As String)
+        If Not cbAutoSetSSPDM.Checked Then Exit Sub
+        Dim speed As Long = CLng(SendCommandReadValue("HSPD", axis, "Request high speed for the " & axis & " axis"))
+        If speed = 0 Then speed = CLng(SendCommandReadValue("HSPD", "", "Request global high speed"))
+        Dim mode As Integer
+        If speed < 65000 Then
+            mode = 1
+        ElseIf speed < 130000 Then
+            mode = 2
+        ElseIf speed < 325000 Then
+            mode = 3
+        ElseIf speed < 650000 Then
+            mode = 4
+        ElseIf speed < 1300000 Then
+            mode = 5
+        ElseIf speed < 3200000 Then
+            mode = 6
+        Else
+            mode = 7
+        End If
+        SendCommandSetValue("SSPDM", axis, mode.ToString, "Set speed change mode for the " & axis & " axis")
+    End Sub
+
+    ''' <summary>Sends the stop command to each selected axis.</summary>
+    Public Sub SendStop(ByVal CommandStr As String, ByVal CommentStr As String)
+        If xSel Then SendCommand(CommandStr, "X", CommentStr & " stop the X axis")
+        If ySel Then SendCommand(CommandStr, "Y", CommentStr & " stop the Y axis")
+        If zSel Then SendCommand(CommandStr, "Z", CommentStr & " stop the Z axis")
+        If uSel Then SendCommand(CommandStr, "U", CommentStr & " stop the U axis")
+    End Sub
+
+    ''' <summary>
+    ''' Colours the enable (EO), S-curve (SCV) and soft limit (SL) indicators of each axis from the
+    ''' controller, and refreshes the rates.
+    ''' </summary>
+    Public Sub UpdateControlStatusLogic()
+        Dim eo() As Panel = {EO1, EO2, EO3, EO4}
+        Dim scv() As Panel = {SCVx, SCVy, SCVz, SCVu}
+        Dim sfl() As Panel = {SFLx, SFLy, SFLz, SFLu}
+        For i As Integer = 1 To 4
+            Dim axis As String = IndextoAxis(i)
+            eo(i - 1).BackColor = OnOffColor(SendCommandReadValue("EO" & i, "", "Request enable status of the " & axis & " axis"))
+            scv(i - 1).BackColor = OnOffColor(SendCommandReadValue("SCV", axis, "Request S-curve of the " & axis & " axis"))
+            If sfl(i - 1).Visible Then sfl(i - 1).BackColor = OnOffColor(SendCommandReadValue("SL", axis, "Request soft limit enable of the " & axis & " axis"))
+        Next
+        UpdateRate()
+    End Sub
+
+    ''' <summary>
+    ''' Brings the expanded settings in line with the controller: power-on enable (EOBOOT bits),
+    ''' output mode (the low three POL bits) and the EXST/EINT boxes.
+    ''' </summary>
+    Public Sub UpdateAdvancedControl()
+        Dim eoboot() As ComboBox = {EOBOOTX, EOBOOTY, EOBOOTZ, EOBOOTU}
+        Dim mode() As ComboBox = {OutputModeX, OutputModeY, OutputModeZ, OutputModeU}
+        Dim boot As Long = CLng(SendCommandReadValue("EOBOOT", "", "Request power-on enable"))
+        For i As Integer = 0 To 3
+            Dim axis As String = IndextoAxis(i + 1)
+            Dim pol As Long = CLng(SendCommandReadValue("POL", axis, "Request polarity of the " & axis & " axis"))
+            eoboot(i).SelectedIndex = CInt(BitAND(boot, 1 << i) >> i)
+            mode(i).SelectedIndex = CInt(BitAND(pol, 7))
+        Next
+        EXSTEnable.Checked = SendCommandReadValue("EXST", "", "Request external start") = "1"
+        EINTEnable.Checked = SendCommandReadValue("EINT", "", "Request external interrupt") = "1"
+    End Sub
+
+    Private Function OnOffColor(ByVal reply As String) As Color
+        If reply = "1" Then Return Color.LightGreen
+        Return Color.LightGray
+    End Function
+#End Region
+
 End Class

@@ -1349,11 +1349,11 @@ Public Class frmMain
     Private Sub AutoUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AutoUpdateToolStripMenuItem.Click
         'Pop-up window for updates will appear when new updates are found
         'Auto-download and install of the updated will occur thereafter
-        frmAutoupdate.ShowDialog()
+        frmMySettings.ShowDialog()
     End Sub
 
     Private Sub DeveloperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeveloperToolStripMenuItem.Click
-        frmDeveloper.ShowDialog()
+        frmUpdateLink.ShowDialog()
     End Sub
 
     Private Sub EchoCommandViewerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EchoCommandViewerToolStripMenuItem.Click

@@ -1,0 +1,17 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, runs the tests under Mono inside Xvfb, and prints
+# "N passed, N failed". Needs mono-complete, xvfb, socat and gcc (see .ci/run).
+set -uo pipefail
+cd "$(dirname "$0")/.."
+export MONO_IOMAP=all
+dotnet build tests/CommanderTerminalVBNET.Tests.vbproj -nologo -v q || exit 1
+console="${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe"
+out=$(mktemp)
+timeout 1200 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$console" tests/bin/Debug/net48/CommanderTerminalVBNET.Tests.dll \
+  --inprocess --noresult --labels=Before 2>&1 | tee "$out"
+summary=$(grep -m1 -E '^\s*Test Count:' "$out")
+passed=$(sed -nE 's/.*Passed: ([0-9]+).*/\1/p' <<< "$summary")
+failed=$(sed -nE 's/.*Failed: ([0-9]+).*/\1/p' <<< "$summary")
+rm -f "$out"
+echo "${passed:-0} passed, ${failed:-1} failed"
+[ -n "$summary" ] && [ "${failed:-1}" -eq 0 ] && [ "${passed:-0}" -gt 0 ]
