@@ -427,6 +427,8 @@ Public Class frmMain
                 End If
             End If
 
+            ' Nothing is identified when no link was opened above.
+            If Not ComStatus Then Exit Sub
             'Identify the controller identifier 
             CMDaddress = "VER"
             CMDFirmwareVer = SendReceiveCommander(CMDaddress)

@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Linq
 Imports Commander_Terminal_VB_NET.My
 
 ''' <summary>
@@ -50,5 +51,55 @@ Public Class TestSupport
     ''' <summary>What the stand-in controller holds for a name.</summary>
     Public Shared Function Held(name As String) As String
         Return CommanderHIDDriver.Units(0).Reply(name)
+    End Function
+End Class
+
+''' <summary>
+''' Answers the message boxes that a call shows (closing each) and gives back their texts.
+''' </summary>
+Public Class Dialogs
+    Private Shared ReadOnly Shown As New List(Of String)
+    Private Shared ReadOnly Answering As New Timer With {.Interval = 50}
+    Private Shared FileName As String
+
+    Shared Sub New()
+        AddHandler Answering.Tick, AddressOf Answer
+    End Sub
+
+    ''' <summary>Runs the call; a file dialog it opens is given fileName and accepted.</summary>
+    Public Shared Function Run(action As Action, Optional fileName As String = Nothing) As List(Of String)
+        Shown.Clear()
+        Dialogs.FileName = fileName
+        Answering.Start()
+        Try
+            action()
+        Finally
+            Answering.Stop()
+        End Try
+        Return New List(Of String)(Shown)
+    End Function
+
+    Private Shared Sub Answer(sender As Object, e As EventArgs)
+        For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim kind As String = form.GetType().Name
+            If kind = "MessageBoxForm" Then
+                Shown.Add(CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form)))
+                form.Close()
+            ElseIf kind = "FileDialogForm" AndAlso FileName IsNot Nothing Then
+                Dim name As Control = FindControl(form, Function(c) TypeOf c Is ComboBox AndAlso c.Name = "fileNameComboBox")
+                If name IsNot Nothing Then name.Text = FileName
+                CType(FindControl(form, Function(c) TypeOf c Is Button AndAlso (c.Text = "Save" OrElse c.Text = "Open" OrElse c.Text = "OK")), Button).PerformClick()
+                Shown.Add(FileName)
+            End If
+        Next
+    End Sub
+
+    Private Shared Function FindControl(parent As Control, test As Func(Of Control, Boolean)) As Control
+        For Each c As Control In parent.Controls
+            If test(c) Then Return c
+            Dim inner As Control = FindControl(c, test)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
     End Function
 End Class

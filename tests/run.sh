@@ -5,9 +5,10 @@ set -uo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
 dotnet build tests/CommanderTerminalVBNET.Tests.vbproj -nologo -v q || exit 1
+gcc -shared -fPIC -o stubs/ptyshim/ptyshim.so stubs/ptyshim/ptyshim.c -ldl || exit 1
 console="${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe"
 out=$(mktemp)
-timeout 1200 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$console" tests/bin/Debug/net48/CommanderTerminalVBNET.Tests.dll \
+timeout 1200 xvfb-run -a -s "-screen 0 1280x1024x24" env LD_PRELOAD="$PWD/stubs/ptyshim/ptyshim.so" mono "$console" tests/bin/Debug/net48/CommanderTerminalVBNET.Tests.dll \
   --inprocess --noresult --labels=Before 2>&1 | tee "$out"
 summary=$(grep -m1 -E '^\s*Test Count:' "$out")
 passed=$(sed -nE 's/.*Passed: ([0-9]+).*/\1/p' <<< "$summary")
