@@ -1,4 +1,4 @@
-<TestFixture>
+<TestFixture, Order(1)>
 Public Class MainWindowTests
     Private ReadOnly Property Main As frmMain = TestSupport.Main
 

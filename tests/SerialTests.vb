@@ -1,5 +1,5 @@
 ''' <summary>RS-485: the program against the serial stand-in behind a pseudo-terminal.</summary>
-<TestFixture>
+<TestFixture, Order(2)>
 Public Class SerialTests
     Const Port As String = "/tmp/ttyCMD-test"
     Private ReadOnly Property Main As frmMain = TestSupport.Main

@@ -21,6 +21,7 @@ Public Class TestSupport
         For Each image As String In {MySettings.Default.Background4CRimage, MySettings.Default.Background4EXimage}
             File.Copy(Path.Combine(TestContext.CurrentContext.TestDirectory, "Resources", image), imageFolder & image, True)
         Next
+        Dialogs.Start()
         Main.Show()
         Application.DoEvents()
     End Sub
@@ -42,6 +43,7 @@ Public Class TestSupport
 
     Public Shared Sub ConnectUsb()
         If Main.ConnectButton.Text = "Connect" Then Main.ConnectButton.PerformClick()
+        WaitFor(Function() Main.MotorStatusToolStripMenuItem.Enabled)
     End Sub
 
     Public Shared Sub Disconnect()
@@ -55,26 +57,30 @@ Public Class TestSupport
 End Class
 
 ''' <summary>
-''' Answers the message boxes that a call shows (closing each) and gives back their texts.
+''' Answers the message boxes the program shows (closing each) and the file dialogs it opens.
 ''' </summary>
 Public Class Dialogs
     Private Shared ReadOnly Shown As New List(Of String)
     Private Shared ReadOnly Answering As New Timer With {.Interval = 50}
     Private Shared FileName As String
 
-    Shared Sub New()
+    ''' <summary>From the start on, every message box is answered, so none can stop a run.</summary>
+    Public Shared Sub Start()
         AddHandler Answering.Tick, AddressOf Answer
+        Answering.Start()
     End Sub
 
-    ''' <summary>Runs the call; a file dialog it opens is given fileName and accepted.</summary>
+    ''' <summary>
+    ''' Runs the call and gives back the messages it showed; a file dialog it opens is given
+    ''' fileName and accepted.
+    ''' </summary>
     Public Shared Function Run(action As Action, Optional fileName As String = Nothing) As List(Of String)
         Shown.Clear()
         Dialogs.FileName = fileName
-        Answering.Start()
         Try
             action()
         Finally
-            Answering.Stop()
+            Dialogs.FileName = Nothing
         End Try
         Return New List(Of String)(Shown)
     End Function
@@ -83,13 +89,15 @@ Public Class Dialogs
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
             Dim kind As String = form.GetType().Name
             If kind = "MessageBoxForm" Then
-                Shown.Add(CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form)))
+                Dim text As String = CStr(form.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form))
+                Console.WriteLine("Message box: " & text)
+                Shown.Add(text)
                 form.Close()
-            ElseIf kind = "FileDialogForm" AndAlso FileName IsNot Nothing Then
-                Dim name As Control = FindControl(form, Function(c) TypeOf c Is ComboBox AndAlso c.Name = "fileNameComboBox")
-                If name IsNot Nothing Then name.Text = FileName
-                CType(FindControl(form, Function(c) TypeOf c Is Button AndAlso (c.Text = "Save" OrElse c.Text = "Open" OrElse c.Text = "OK")), Button).PerformClick()
-                Shown.Add(FileName)
+            ElseIf kind = "DialogForm" AndAlso FileName IsNot Nothing Then
+                FindControl(form, Function(c) TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                Dim accept As Button = CType(FindControl(form, Function(c) TypeOf c Is Button AndAlso (c.Text = "Save" OrElse c.Text = "Open")), Button)
+                FileName = Nothing
+                form.BeginInvoke(New Action(AddressOf accept.PerformClick))
             End If
         Next
     End Sub

@@ -15,6 +15,10 @@ Public Class SimulatedController
     Public Sub New(name As String, serialNumber As String)
         Me.Name = name
         Me.SerialNumber = serialNumber
+        ' Power-on speed settings: the program divides by ACC and DEC.
+        For Each setting As String In {"HSPD=10000", "LSPD=1000", "ACC=300", "DEC=300"}
+            Reply(setting)
+        Next
     End Sub
 
     ''' <summary>Carries out one command and returns the reply.</summary>
