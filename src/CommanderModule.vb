@@ -70,7 +70,8 @@ Public Module CommanderModule
             End SyncLock
         End If
 
-        If frmMain.CMDEcho AndAlso viewCommandEchoForm Then
+        ' The viewer is written only from the window's own thread (downloads send from a worker).
+        If viewCommandEchoForm AndAlso Not CommandEchoForm.InvokeRequired AndAlso frmMain.CMDEcho Then
             CommandEchoForm.EchoCommand = command
             CommandEchoForm.EchoReply = reply
             CommandEchoForm.rtbEcho.AppendText(command & "   " & reply & "   " & frmMain.CMDComments & vbLf & "> ")

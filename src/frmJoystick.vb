@@ -1,3 +1,7 @@
+''' <summary>
+''' Joystick control panel. The program names nothing that it shows, so it is a plain panel that
+''' the main window places, shows and keeps in its layouts.
+''' </summary>
 Public Class frmJoystick
     Inherits Form
 

@@ -1,3 +1,7 @@
+''' <summary>
+''' PCL Registers panel (Service menu, Ctrl+Shift+R). The program names nothing that it shows,
+''' so it is a plain panel that the main window places and shows.
+''' </summary>
 Public Class frmPCLRegisters
     Inherits Form
 

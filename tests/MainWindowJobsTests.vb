@@ -91,7 +91,7 @@ Public Class MainWindowJobsTests
     End Sub
 End Class
 
-''' <summary>Runs last: Exit closes the main window.</summary>
+''' <summary>Runs last: Exit closes the main window (inside a message loop, as in the program).</summary>
 <TestFixture, Order(99)>
 Public Class ExitTests
     <Test>
@@ -99,7 +99,13 @@ Public Class ExitTests
         Dim main As frmMain = TestSupport.Main
         TestSupport.ConnectUsb()
         main.MotorControlToolStripMenuItem.PerformClick()
-        main.ExitToolStripMenuItem.PerformClick()
+        Dim clickExit As New Timer With {.Interval = 100}
+        AddHandler clickExit.Tick, Sub()
+                                       clickExit.Stop()
+                                       main.ExitToolStripMenuItem.PerformClick()
+                                   End Sub
+        clickExit.Start()
+        Application.Run(main)
         Assert.That(ComStatus, [Is].False)
         Assert.That(motorControlForm.ControlTimer.Enabled, [Is].False)
         Assert.That(main.IsDisposed, [Is].True)

@@ -27,8 +27,8 @@ Public Class TestSupport
     End Sub
 
     ''' <summary>Calls a handler that the designer wires to an event with no PerformClick.</summary>
-    Public Shared Sub Raise(target As Object, handler As String, e As EventArgs)
-        target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {target, e})
+    Public Shared Sub Raise(target As Object, handler As String, e As EventArgs, Optional sender As Object = Nothing)
+        target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {If(sender, target), e})
     End Sub
 
     ''' <summary>Lets the window's timers run until the condition holds (at most five seconds).</summary>
@@ -83,6 +83,10 @@ Public Class Dialogs
             Dialogs.FileName = Nothing
         End Try
         Return New List(Of String)(Shown)
+    End Function
+
+    Public Shared Function Seen(text As String) As Boolean
+        Return Shown.Contains(text)
     End Function
 
     Private Shared Sub Answer(sender As Object, e As EventArgs)

@@ -26,7 +26,7 @@ Public Class SimulatedController
         Dim cmd As String = command.Trim().ToUpperInvariant()
         Dim eq As Integer = cmd.IndexOf("="c)
         If eq > 0 Then
-            Dim key As String = cmd.Substring(0, eq), value As String = cmd.Substring(eq + 1).Trim()
+            Dim key As String = cmd.Substring(0, eq), value As String = command.Trim().Substring(eq + 1).Trim()
             If key = "ID" Then
                 pendingID = value
             ElseIf key = "%SRID" Then
