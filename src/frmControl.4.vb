@@ -370,7 +370,7 @@ Partial Public Class frmControl
     End Sub
 
     ''' <summary>
-    ''' Colours the enable (EO), S-curve (SCV) and soft limit (SL) indicators of each axis from the
+    ''' Colours the enable (EO), S-curve (SCV) and soft limit (SFL) indicators of each axis from the
     ''' controller, and refreshes the rates.
     ''' </summary>
     Public Sub UpdateControlStatusLogic()
@@ -381,7 +381,7 @@ Partial Public Class frmControl
             Dim axis As String = IndextoAxis(i)
             eo(i - 1).BackColor = OnOffColor(SendCommandReadValue("EO" & i, "", "Request enable status of the " & axis & " axis"))
             scv(i - 1).BackColor = OnOffColor(SendCommandReadValue("SCV", axis, "Request S-curve of the " & axis & " axis"))
-            If sfl(i - 1).Visible Then sfl(i - 1).BackColor = OnOffColor(SendCommandReadValue("SL", axis, "Request soft limit enable of the " & axis & " axis"))
+            If sfl(i - 1).Visible Then sfl(i - 1).BackColor = OnOffColor(SendCommandReadValue("SFL", axis, "Request soft limit enable of the " & axis & " axis"))
         Next
         UpdateRate()
     End Sub

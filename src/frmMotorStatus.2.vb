@@ -678,4 +678,55 @@ Partial Public Class frmMotorStatus
 
 
  
+
+    ''' <summary>
+    ''' Polls each axis's step position (P), speed (PS) and status (MST) and lights the status
+    ''' indicators from the MST bits; the settings are refreshed too while expanded. The timer is
+    ''' off for the round and always restarted, as in the other panels.
+    ''' </summary>
+    Private Sub TimerMST_Tick(sender As Object, e As EventArgs) Handles TimerMST.Tick
+        Dim mst As Long
+        TimerMST.Enabled = False
+        If Not frmMain.CMDtimerEcho Then frmMain.CMDEcho = False
+        On Error GoTo Exit_Line
+
+        mst = ShowAxisStatus("X", PX, PSX, MSTX, txtMSTX, PLimitX, NLimitX, HomeX, AlarmX, DecelX, InPositionX)
+        ' External start and emergency stop are reported in the X axis status.
+        ExternalStart.BackColor = StatusColor(mst, 16384)
+        EmergencyStop.BackColor = StatusColor(mst, 32768)
+        ShowAxisStatus("Y", PY, PSY, MSTY, txtMSTY, PLimitY, NLimitY, HomeY, AlarmY, DecelY, InPositionY)
+        ShowAxisStatus("Z", PZ, PSZ, MSTZ, txtMSTZ, PLimitZ, NLimitZ, HomeZ, AlarmZ, DecelZ, InPositionZ)
+        ShowAxisStatus("U", PU, PSU, MSTU, txtMSTU, PLimitU, NLimitU, HomeU, AlarmU, DecelU, InPositionU)
+        If settingsExpand Then UpdateMotorStatusLogic()
+Exit_Line:
+        TimerMST.Enabled = True
+        frmMain.CMDEcho = True
+    End Sub
+
+    ''' <summary>
+    ''' MST bits: 1, 2, 4 moving, 8 alarm, 16 +limit, 32 -limit, 64 home, 128 slow-down, 2048
+    ''' in-position (as the test window reads them). Returns the status value.
+    ''' </summary>
+    Private Function ShowAxisStatus(axis As String, position As TextBox, speed As TextBox, status As TextBox,
+                                    statusValue As TextBox, plus As Panel, minus As Panel, home As Panel,
+                                    alarm As Panel, slowDown As Panel, inPosition As Panel) As Long
+        Dim mst As Long
+        position.Text = SendReceiveCommander("P" & axis)
+        speed.Text = SendReceiveCommander("PS" & axis)
+        mst = CLng(SendReceiveCommander("MST" & axis))
+        statusValue.Text = mst.ToString
+        status.Text = If(BitAND(mst, 7) <> 0, "MOVING", "IDLE")
+        alarm.BackColor = StatusColor(mst, 8)
+        plus.BackColor = StatusColor(mst, 16)
+        minus.BackColor = StatusColor(mst, 32)
+        home.BackColor = StatusColor(mst, 64)
+        slowDown.BackColor = StatusColor(mst, 128)
+        inPosition.BackColor = StatusColor(mst, 2048)
+        Return mst
+    End Function
+
+    Private Function StatusColor(mst As Long, bit As Long) As Color
+        If BitAND(mst, bit) = bit Then Return Color.Green
+        Return Color.White
+    End Function
 End Class

@@ -26,12 +26,12 @@ Partial Public Class frmMotorStatus
     ''' them are bound at run time rather than checked when compiling. Being Public, they can be
     ''' changed by any code that holds this form instance.
     ''' </summary>
-    Public widthStatus, widthExpandStatus
+    Public widthStatus = 541, widthExpandStatus = 770
     ''' <summary>
-    ''' Like the width pair, these have no As clause, so each is an Object and stays Nothing until
-    ''' something assigns it.
+    ''' Like the width pair, these have no As clause, so each is an Object. The collapsed and
+    ''' expanded sizes are the form's minimum and maximum sizes.
     ''' </summary>
-    Public heightStatus, heightExpandStatus
+    Public heightStatus = 207, heightExpandStatus = 357
 #End Region
 
 End Class

@@ -27,7 +27,12 @@ Public Class SimulatedController
         Dim eq As Integer = cmd.IndexOf("="c)
         If eq > 0 Then
             Dim key As String = cmd.Substring(0, eq), value As String = command.Trim().Substring(eq + 1).Trim()
-            If key = "ID" Then
+            Dim bit As Match = Regex.Match(key, BitRegister)
+            If bit.Success Then
+                Dim mask As Long = 1L << (CInt(bit.Groups(2).Value) - 1)
+                Dim register As Long = CLng(Get_(bit.Groups(1).Value))
+                Values(bit.Groups(1).Value) = If(CLng(value) <> 0, register Or mask, register And Not mask).ToString()
+            ElseIf key = "ID" Then
                 pendingID = value
             ElseIf key = "%SRID" Then
                 SetID(value)
@@ -37,12 +42,12 @@ Public Class SimulatedController
             Return "OK"
         End If
         If Regex.IsMatch(cmd, "^([XYZU]-?\d+)+$") Then
-            For Each m As Match In Regex.Matches(cmd, "([XYZU])(-?\d+)")
-                Dim target As Long = CLng(m.Groups(2).Value)
-                If incremental Then target += CLng(Get_("P" & m.Groups(1).Value))
-                Values("P" & m.Groups(1).Value) = target.ToString()
-                Values("E" & m.Groups(1).Value) = target.ToString()
-            Next
+            ' With the buffer on, a move waits in the buffer until BSTART.
+            If bufferOn Then
+                buffered.Add(cmd)
+                Return "OK"
+            End If
+            Move(cmd)
             Return "OK"
         End If
         Select Case cmd
@@ -51,6 +56,18 @@ Public Class SimulatedController
             Case "%SN" : Return SerialNumber
             Case "ABS" : incremental = False : Return "OK"
             Case "INC" : incremental = True : Return "OK"
+            Case "BO", "BF"
+                bufferOn = cmd = "BO"
+                Return "OK"
+            Case "BSTART"
+                For Each held As String In buffered.GetRange(bufferStart, buffered.Count - bufferStart)
+                    Move(held)
+                Next
+                bufferStart = buffered.Count
+                Return "OK"
+            Case "BSTAT"
+                ' Enabled, start and end of the moves held, and the places still free.
+                Return String.Join(":", If(bufferOn, 1, 0), bufferStart, buffered.Count, BufferSize - buffered.Count)
             Case "STORE"
                 If pendingID <> "" Then SetID(pendingID)
                 pendingID = ""
@@ -59,8 +76,27 @@ Public Class SimulatedController
         ' Actions that the controller carries out and acknowledges: stop, abort, clear, jog,
         ' home and Z-index moves of an axis.
         If Regex.IsMatch(cmd, "^((STOP|ABORT|CLR)[XYZU]?|[JHLZ]([XYZU])?[+-]?[XYZU]?[+-])$") Then Return "OK"
+        Dim bitRead As Match = Regex.Match(cmd, BitRegister)
+        If bitRead.Success Then Return ((CLng(Get_(bitRead.Groups(1).Value)) >> (CInt(bitRead.Groups(2).Value) - 1)) And 1).ToString()
         Return Get_(cmd)
     End Function
+
+    ''' <summary>One bit of a register: DO1 is bit 0 of DO, IO32 bit 31 of IO.</summary>
+    Const BitRegister As String = "^(DO|DI|IO|EO)([1-9]|[12][0-9]|3[0-2])$"
+    Const BufferSize As Integer = 100
+    Private bufferOn As Boolean
+    Private bufferStart As Integer
+    Private ReadOnly buffered As New List(Of String)
+
+    ' A move sets the step position and the encoder count of each axis it names.
+    Private Sub Move(command As String)
+        For Each m As Match In Regex.Matches(command, "([XYZU])(-?\d+)")
+            Dim target As Long = CLng(m.Groups(2).Value)
+            If incremental Then target += CLng(Get_("P" & m.Groups(1).Value))
+            Values("P" & m.Groups(1).Value) = target.ToString()
+            Values("E" & m.Groups(1).Value) = target.ToString()
+        Next
+    End Sub
 
     Private Function Get_(key As String) As String
         Dim value As String = Nothing
