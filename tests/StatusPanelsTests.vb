@@ -2,7 +2,11 @@
 <TestFixture, Order(5)>
 Public Class StatusPanelsTests
     Private ReadOnly Property Main As frmMain = TestSupport.Main
-    Private ReadOnly Property Unit As SimulatedController = CommanderHIDDriver.Units(0)
+    Private ReadOnly Property Unit As SimulatedController
+        Get
+            Return CommanderHIDDriver.Units(0)
+        End Get
+    End Property
 
     <SetUp>
     Public Sub Connect()
