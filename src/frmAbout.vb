@@ -6,6 +6,7 @@ Public Class frmAbout
     Inherits Form
     Friend WithEvents lblAbout As New Label
     Friend WithEvents btnOK As New Button
+    Friend WithEvents btnHistory As New Button
 
     Public Sub New()
         Me.Text = "About"
@@ -19,6 +20,10 @@ Public Class frmAbout
         btnOK.Location = New Point(233, 112)
         btnOK.DialogResult = DialogResult.OK
         Me.AcceptButton = btnOK
+        btnHistory.Text = "Version History"
+        btnHistory.Location = New Point(12, 112)
+        btnHistory.AutoSize = True
+        Me.Controls.Add(btnHistory)
         Me.Controls.Add(lblAbout)
         Me.Controls.Add(btnOK)
     End Sub
@@ -29,6 +34,10 @@ Public Class frmAbout
             "Build: " & GlobalBuildVersion & vbCrLf &
             "DLL version: " & frmMain.DLLVersion & vbCrLf &
             "Firmware version: " & frmMain.CMDFirmwareVer
+    End Sub
+
+    Private Sub btnHistory_Click(sender As Object, e As EventArgs) Handles btnHistory.Click
+        frmHistory.ShowDialog(Me)
     End Sub
 
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click

@@ -66,8 +66,12 @@ Public Class frmDownloadUpdate
         Dim everyonesDirectory As DirectoryInfo = New DirectoryInfo(whereToSave)
         Dim directorySecurity As DirectorySecurity = New DirectorySecurity()
         Dim directoryAccessRule As FileSystemAccessRule = New FileSystemAccessRule(everyone, FileSystemRights.Modify, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow)
-        directorySecurity.AddAccessRule(directoryAccessRule)
-        everyonesDirectory.SetAccessControl(directorySecurity)
+        ' Where the user has no Windows account (Mono), the folder keeps the rights it has.
+        Try
+            directorySecurity.AddAccessRule(directoryAccessRule)
+            everyonesDirectory.SetAccessControl(directorySecurity)
+        Catch ex As System.Security.Principal.IdentityNotMappedException
+        End Try
         DeleteFilesInsideFolder(whereToSave)
 
         If frmMain.GUIVersion = 64 Then
@@ -92,7 +96,8 @@ Public Class frmDownloadUpdate
     Sub DownLoadFinished()
         TimerUpdate.Enabled = False
         frmExcract.Show()
-        Hide()
+        ' Closing, not only hiding, ends the dialog so the main window is enabled again (Mono).
+        Close()
     End Sub
     Public Sub DeleteFilesInsideFolder(ByVal target_folder_path As String)
         Dim old_files As String() = Directory.GetFiles(target_folder_path)

@@ -66,24 +66,19 @@ Public Class StatusPanelsTests
     <Test>
     Public Sub SoftLimitSetInSetupShowsInStatus()
         Dim setup As frmSoftlimits = Commander_Terminal_VB_NET.My.MyProject.Forms.frmSoftlimits
-        Dim drive As New Timer With {.Interval = 100}
-        AddHandler drive.Tick, Sub()
-                                   If Not setup.Visible Then Exit Sub
-                                   drive.Stop()
-                                   setup.txtSFLP.Text = "5000"
-                                   TestSupport.Raise(setup, "txtSFLP_KeyDown", New KeyEventArgs(Keys.Enter))
-                                   setup.Close()
-                               End Sub
         Unit.Reply("SFLX=1")
         Main.MotorStatusToolStripMenuItem.PerformClick()
         Main.SoftLimitStatusToolStripMenuItem.PerformClick()
         Try
-            drive.Start()
+            TestSupport.WhenShown(setup, Sub()
+                                             setup.txtSFLP.Text = "5000"
+                                             TestSupport.Raise(setup, "txtSFLP_KeyDown", New KeyEventArgs(Keys.Enter))
+                                             setup.Close()
+                                         End Sub)
             motorStatusForm.btnSoftLimitSet.PerformClick()
             Assert.That(TestSupport.Held("SFLPX"), [Is].EqualTo("5000"))
             Assert.That(TestSupport.WaitFor(Function() softLimitStatusForm.xSLp.Text = "5000"), [Is].True)
         Finally
-            drive.Stop()
             Main.SoftLimitStatusToolStripMenuItem.PerformClick()
             Main.MotorStatusToolStripMenuItem.PerformClick()
         End Try

@@ -41,6 +41,17 @@ Public Class TestSupport
         Return condition()
     End Function
 
+    ''' <summary>Runs the action once, on the form's own thread, as soon as the form shows.</summary>
+    Public Shared Sub WhenShown(form As Form, action As Action)
+        Dim drive As New Timer With {.Interval = 100}
+        AddHandler drive.Tick, Sub()
+                                   If Not form.Visible Then Exit Sub
+                                   drive.Stop()
+                                   action()
+                               End Sub
+        drive.Start()
+    End Sub
+
     Public Shared Sub ConnectUsb()
         If Main.ConnectButton.Text = "Connect" Then Main.ConnectButton.PerformClick()
         WaitFor(Function() Main.MotorStatusToolStripMenuItem.Enabled)

@@ -1,0 +1,122 @@
+Imports Commander_Terminal_VB_NET.My
+
+''' <summary>
+''' Help, About and updates, with the update server stand-in's files served on this machine.
+''' IsConnectionAvailable checks a fixed outside address that cannot be reached here, so a test
+''' that needs the online path sets frmMain.OnlineBol itself.
+''' </summary>
+<TestFixture, Order(7)>
+Public Class UpdateTests
+    Private ReadOnly Property Main As frmMain = TestSupport.Main
+    Private server As Process
+
+    <OneTimeSetUp>
+    Public Sub ServeUpdateFiles()
+        Dim files As String = Path.GetFullPath(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", "..", "..", "..", "stubs", "update-server"))
+        server = Process.Start(New ProcessStartInfo("python3", "-m http.server 8000 --bind 127.0.0.1 --directory " & files) With {.UseShellExecute = False, .RedirectStandardError = True})
+        Assert.That(TestSupport.WaitFor(Function() Served("Version.txt") = "1.5a"), [Is].True)
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub StopServer()
+        server.Kill()
+        MySettings.Default.Reset()
+    End Sub
+
+    <TearDown>
+    Public Sub Offline()
+        Main.OnlineBol = False
+    End Sub
+
+    Private Shared Function Served(file As String) As String
+        Try
+            Return New Net.WebClient().DownloadString("http://127.0.0.1:8000/" & file)
+        Catch ex As Net.WebException
+            Return ""
+        End Try
+    End Function
+
+    <Test>
+    Public Sub OfflineUpdateSaysThereIsNoConnection()
+        Assert.That(Main.btnOnline.Text, [Is].EqualTo("Offline"))
+        Assert.That(Dialogs.Run(Sub() Main.btnUpdate.PerformClick()),
+                    [Is].EqualTo({"I do not an internet connection, so I can not check an update!"}))
+    End Sub
+
+    <Test>
+    Public Sub LinksLoadedInAutoUpdateLeadToDownloadAndExtract()
+        Dim folder As String = Main.AppData & MySettings.Default.AscriptSettingsLocation
+        Directory.CreateDirectory(folder)
+        File.WriteAllLines(folder & "Settings.txt", {"False", "http://127.0.0.1:8000/", "http://127.0.0.1:8000/Update.zip"})
+        MySettings.Default.UpdateLink = "http://127.0.0.1:1/"
+        Dim autoUpdate As frmMySettings = MyProject.Forms.frmMySettings
+        TestSupport.WhenShown(autoUpdate, Sub() autoUpdate.btnLoadAndSave.PerformClick())
+        Main.AutoUpdateToolStripMenuItem.PerformClick()
+        Assert.That(MySettings.Default.UpdateLink, [Is].EqualTo("http://127.0.0.1:8000/"))
+
+        Main.OnlineBol = True
+        Dim update As frmDownloadUpdate = MyProject.Forms.frmDownloadUpdate
+        Dim newVersion As String = "", news As String = ""
+        TestSupport.WhenShown(update, Sub()
+                                          newVersion = update.lblNewVersion.Text
+                                          news = update.txtInfoNewUpdate.Text
+                                          update.btnDownload.PerformClick()
+                                      End Sub)
+        Main.btnUpdate.PerformClick()
+        Assert.That(newVersion, [Is].EqualTo("New Version is:  1.5a"))
+        StringAssert.StartsWith("Version 1.5a", news)
+        Dim store As String = Main.AppData & MySettings.Default.UpdateLocalStore
+        Assert.That(File.Exists(store & "Update.zip"), [Is].True)
+        Assert.That(TestSupport.WaitFor(Function() File.Exists(store & "UpdateReadMe.txt")), [Is].True)
+        StringAssert.StartsWith("The update has been extracted", MyProject.Forms.frmExcract.lblExtract.Text)
+        MyProject.Forms.frmExcract.Close()
+        Assert.That(Main.Enabled, [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub AboutOpensAndVersionHistoryShowsServedHistory()
+        Main.OnlineBol = True
+        Main.AboutToolStripMenuItem1.PerformClick()
+        Dim about As frmAbout = MyProject.Forms.frmAbout
+        Try
+            StringAssert.Contains("Firmware version: ", about.lblAbout.Text)
+            Dim history As frmHistory = MyProject.Forms.frmHistory
+            Dim shown As String = ""
+            TestSupport.WhenShown(history, Sub()
+                                               shown = history.TextBox1.Text
+                                               history.Close()
+                                           End Sub)
+            about.btnHistory.PerformClick()
+            StringAssert.StartsWith("Version 1.5a" & vbCrLf, shown)
+        Finally
+            about.Close()
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub MissingManualGivesTheCodesMessage()
+        Assert.That(Dialogs.Run(Sub() Main.CommandReferenceManualToolStripMenuItem.PerformClick()),
+                    [Is].EqualTo({"Command Reference Manual could not be loaded."}))
+    End Sub
+
+    <Test>
+    Public Sub DeveloperLinksShowInAutoUpdate()
+        Dim developer As frmUpdateLink = MyProject.Forms.frmUpdateLink
+        TestSupport.WhenShown(developer, Sub()
+                                             developer.txtUpdatelink.Text = "http://127.0.0.1:8000/dev/"
+                                             developer.txtDownloadlink.Text = "http://127.0.0.1:8000/dev/Update.zip"
+                                             developer.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                                         End Sub)
+        TestSupport.Raise(Main, "DeveloperToolStripMenuItem_Click", EventArgs.Empty)
+        Assert.That(MySettings.Default.UpdateLink, [Is].EqualTo("http://127.0.0.1:8000/dev/"))
+
+        Dim autoUpdate As frmMySettings = MyProject.Forms.frmMySettings
+        Dim shownLink As String = ""
+        TestSupport.WhenShown(autoUpdate, Sub()
+                                              shownLink = autoUpdate.lblUpdatelink.Text
+                                              autoUpdate.Close()
+                                          End Sub)
+        Main.AutoUpdateToolStripMenuItem.PerformClick()
+        Assert.That(shownLink, [Is].EqualTo("http://127.0.0.1:8000/dev/"))
+    End Sub
+End Class
