@@ -73,9 +73,19 @@ Public Class SimulatedController
                 pendingID = ""
                 Return "OK"
         End Select
-        ' Actions that the controller carries out and acknowledges: stop, abort, clear, jog,
-        ' home and Z-index moves of an axis.
-        If Regex.IsMatch(cmd, "^((STOP|ABORT|CLR)[XYZU]?|[JHLZ]([XYZU])?[+-]?[XYZU]?[+-])$") Then Return "OK"
+        ' Actions that the controller carries out and acknowledges: a jog keeps its axis moving
+        ' (MST 2) until a stop or abort of that axis (or of all axes); home, Z-index, arc and
+        ' circle moves and clears are acknowledged.
+        Dim action As Match = Regex.Match(cmd, "^(?:(STOP|ABORT)([XYZU]?)|J([XYZU])[+-]|CLR[XYZU]|(?:H|HL|Z)[XYZU][+-]|ARCT?|CIRT?)$")
+        If action.Success Then
+            If action.Groups(3).Success Then Values("MST" & action.Groups(3).Value) = "2"
+            If action.Groups(1).Success Then
+                For Each axis As Char In If(action.Groups(2).Value = "", "XYZU", action.Groups(2).Value)
+                    Values("MST" & axis) = "0"
+                Next
+            End If
+            Return "OK"
+        End If
         Dim bitRead As Match = Regex.Match(cmd, BitRegister)
         If bitRead.Success Then Return ((CLng(Get_(bitRead.Groups(1).Value)) >> (CInt(bitRead.Groups(2).Value) - 1)) And 1).ToString()
         Return Get_(cmd)
