@@ -1302,8 +1302,7 @@ Partial Class frmConfigurableIO
         '
         'frmConfigurableIO
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(366, 284)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.IO1)

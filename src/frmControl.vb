@@ -110,10 +110,10 @@ Partial Public Class frmControl
     ''' is typed Object and holds a boxed Integer. Arithmetic on them compiles only with Option
     ''' Strict Off, and then binds at run time.
     ''' </summary>
-    Public widthControl = 50
-    Public heightControl = 50
-    Public heightExpandControl = 707
-    Public widthExpandControl = 1340
+    Public widthControl = 485
+    Public heightControl = 436
+    Public heightExpandControl = 514
+    Public widthExpandControl = 897
 
     ''' <summary>
     ''' Every selection flag starts False, so nothing counts as chosen until code in this class sets

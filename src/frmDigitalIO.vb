@@ -36,7 +36,7 @@ Partial Public Class frmDigitalIO
     ''' Arithmetic or comparisons on them are late-bound, which only compiles with Option Strict
     ''' Off. Giving them a type changes how callers bind to them.
     ''' </summary>
-    Public widthDIO = 50, widthExpandDIO = 850, heightDIO = 50, heightExpandDIO = 400
+    Public widthDIO = 300, widthExpandDIO = 850, heightDIO = 239, heightExpandDIO = 400
 
     Public SYncWindMinMAxFocus As Boolean
     Public SyncPositionHasFocus As Boolean
