@@ -83,9 +83,19 @@ Public Class MainWindowJobsTests
             StringAssert.Contains("VER", CommandEchoForm.rtbEcho.Text)
             StringAssert.Contains("410", CommandEchoForm.rtbEcho.Text)
             StringAssert.Contains("typed", CommandEchoForm.rtbEcho.Text)
+            Dim file As String = Path.Combine(Path.GetTempPath(), "commander-echo.rtf")
+            IO.File.Delete(file)
+            Dialogs.Run(Sub() CommandEchoForm.PerformStore.PerformClick(), file)
+            StringAssert.StartsWith("{\rtf", IO.File.ReadAllText(file))
             TestSupport.Raise(CommandEchoForm, "ClrTermWin_Click", EventArgs.Empty)
             Assert.That(CommandEchoForm.rtbEcho.Text, [Is].EqualTo("> "))
+
+            CommandEchoForm.rbEchoAllCmd.Checked = True
+            Main.EncoderStatusToolStripMenuItem.PerformClick()
+            Assert.That(TestSupport.WaitFor(Function() CommandEchoForm.rtbEcho.Text.Contains("MSTX")), [Is].True)
+            Main.EncoderStatusToolStripMenuItem.PerformClick()
         Finally
+            CommandEchoForm.rbEchoComSent.Checked = True
             Main.EchoCommandViewerToolStripMenuItem.PerformClick()
         End Try
     End Sub
