@@ -22,6 +22,11 @@ Public Module CommanderModule
     Public downloadDone As Boolean = False
     Public clearCode As Boolean = False
     ReadOnly hidLock As New Object
+    ''' <summary>
+    ''' The main window (taken on its own thread): downloads send from a worker thread, where
+    ''' frmMain would name another, unloaded instance.
+    ''' </summary>
+    ReadOnly MainWindow As frmMain = frmMain
 #End Region
 
 #Region "Panels shown inside the main window"
@@ -65,16 +70,16 @@ Public Module CommanderModule
         ElseIf communicationType = 2 Then
             SyncLock hidLock
                 globalSerialPort.DiscardInBuffer()
-                globalSerialPort.Write("@" & frmMain.SerialIDCombo.Text & command & vbCr)
+                globalSerialPort.Write("@" & MainWindow.SerialIDCombo.Text & command & vbCr)
                 reply = globalSerialPort.ReadTo(vbCr)
             End SyncLock
         End If
 
         ' The viewer is written only from the window's own thread (downloads send from a worker).
-        If viewCommandEchoForm AndAlso Not CommandEchoForm.InvokeRequired AndAlso frmMain.CMDEcho Then
+        If viewCommandEchoForm AndAlso Not CommandEchoForm.InvokeRequired AndAlso MainWindow.CMDEcho Then
             CommandEchoForm.EchoCommand = command
             CommandEchoForm.EchoReply = reply
-            CommandEchoForm.rtbEcho.AppendText(command & "   " & reply & "   " & frmMain.CMDComments & vbLf & "> ")
+            CommandEchoForm.rtbEcho.AppendText(command & "   " & reply & "   " & MainWindow.CMDComments & vbLf & "> ")
             CommandEchoForm.rtbEcho.ScrollToCaret()
         End If
         Return reply
