@@ -357,10 +357,9 @@ Partial Public Class frmControl
 
     ''' <summary>Sends the stop command to each selected axis.</summary>
     Public Sub SendStop(ByVal CommandStr As String, ByVal CommentStr As String)
-        If xSel Then SendCommand(CommandStr, "X", CommentStr & " stop the X axis")
-        If ySel Then SendCommand(CommandStr, "Y", CommentStr & " stop the Y axis")
-        If zSel Then SendCommand(CommandStr, "Z", CommentStr & " stop the Z axis")
-        If uSel Then SendCommand(CommandStr, "U", CommentStr & " stop the U axis")
+        For Each axis As String In SelectedAxes()
+            SendCommand(CommandStr, axis, CommentStr & " stop the " & axis & " axis")
+        Next
     End Sub
 
     ''' <summary>
@@ -471,7 +470,7 @@ Partial Public Class frmControl
 
     ''' <summary>Moves the selected axes to their targets, absolute or incremental as chosen.</summary>
     Private Sub TargetMove_Click(sender As Object, e As EventArgs) Handles TargetMove.Click
-        If rbABS.Checked Then SendCommand("ABS", "", "Set absolute move mode") Else SendCommand("INC", "", "Set incremental move mode")
+        If rbABS.Checked Then rbABS_Click(sender, e) Else rbINC_Click(sender, e)
         MoveAxis(1)
     End Sub
 
@@ -490,9 +489,9 @@ Partial Public Class frmControl
             SCmd &= axis & "0"
         Next
         If SCmd = "" Then Exit Sub
-        SendCommand("ABS", "", "Set absolute move mode")
+        rbABS_Click(sender, e)
         SendCommand(SCmd, "", "Return to zero")
-        If rbINC.Checked Then SendCommand("INC", "", "Set incremental move mode")
+        If rbINC.Checked Then rbINC_Click(sender, e)
     End Sub
 
     ''' <summary>
