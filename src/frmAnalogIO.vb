@@ -9,6 +9,7 @@ Public Class frmAnalogIO
 
     Public Sub New()
         Me.Text = "Analog Inputs"
+        Me.ControlBox = False
         Me.FormBorderStyle = FormBorderStyle.FixedToolWindow
         Me.ClientSize = New Size(180, 64)
         Me.Controls.Add(lblAI1)

@@ -113,7 +113,7 @@ L0:
                     BackgroundWorkerDownload.ReportProgress(j / MaxRows * 100)
                     If AryLines(j).Trim() IsNot "" Then
                         UpdateLabel(Tasklabel, ("Line " & j) + " loaded " + AryLines(j).Trim())
-                        downloadlistArray(j) = AryLines(j).Trim()
+                        downloadlistArray(downloadlistCount) = AryLines(j).Trim()
                         downloadlistCount = downloadlistCount + 1
                     End If
                 Next
@@ -238,8 +238,8 @@ L0:
                     flash_index = 0
                     For i = 0 To totalLine
                         codes = downloadlistArray(i)
-                        ' Slots left empty, such as lines that were blank in the file, are sent as
-                        ' six spaces. This is the same filler used to clear unused addresses.
+                        ' Empty slots are sent as six spaces. This is the same filler used to
+                        ' clear unused addresses.
                         If codes = "" Then codes = "      "
                         strDownload = "SA" & i & "=" & codes
                         UpdateLabel(Tasklabel, strDownload)

@@ -1438,6 +1438,7 @@ Partial Class frmConfigurableIO
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.PerformStore)
         Me.Controls.Add(Me.Settings)
+        Me.ControlBox = False
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "frmConfigurableIO"
         Me.Text = "Configurable IO"

@@ -382,6 +382,8 @@ Partial Public Class frmControl
         If Not ACCSel Then AccelText.Text = SendCommandReadValue("ACC", IndextoAxis(AccelCombo.SelectedIndex), "Request acceleration time")
         If Not DECSel Then DecelText.Text = SendCommandReadValue("DEC", IndextoAxis(DecelCombo.SelectedIndex), "Request deceleration time")
         UpdateRate()
+        ' UpdateRate switches echo back on; the rest of the poll stays out of the echo too.
+        If Not frmMain.CMDtimerEcho Then frmMain.CMDEcho = False
     End Sub
 
     ''' <summary>

@@ -7,6 +7,7 @@ Public Class frmJoystick
 
     Public Sub New()
         Me.Text = "Joystick Control"
+        Me.ControlBox = False
         Me.FormBorderStyle = FormBorderStyle.FixedToolWindow
         Me.Size = New Size(300, 200)
     End Sub

@@ -517,6 +517,7 @@ Partial Class frmMain
         Me.ToolStripCommand.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.ToolStripCommand.Name = "ToolStripCommand"
         Me.ToolStripCommand.Size = New System.Drawing.Size(100, 27)
+        Me.ToolStripCommand.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ToolStripLabel2
         '
@@ -530,6 +531,7 @@ Partial Class frmMain
         Me.ToolStripReply.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.ToolStripReply.Name = "ToolStripReply"
         Me.ToolStripReply.Size = New System.Drawing.Size(100, 27)
+        Me.ToolStripReply.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'SettingsOpenDialog
         '

@@ -7,6 +7,7 @@ Public Class frmPCLRegisters
 
     Public Sub New()
         Me.Text = "PCL Registers"
+        Me.ControlBox = False
         Me.FormBorderStyle = FormBorderStyle.FixedToolWindow
         Me.Size = New Size(300, 200)
     End Sub

@@ -12,6 +12,7 @@ Public Class frmPulsar
 
     Public Sub New()
         Me.Text = "MPG Control"
+        Me.ControlBox = False
         Me.FormBorderStyle = FormBorderStyle.FixedToolWindow
         Me.ClientSize = New Size(330, 130)
         Dim headings() As String = {"Enable", "Multiplier", "Divider", "Counter"}

@@ -12,6 +12,7 @@ Public Class frmStandalone
 
     Public Sub New()
         Me.Text = "Standalone Control"
+        Me.ControlBox = False
         Me.FormBorderStyle = FormBorderStyle.FixedToolWindow
         Me.ClientSize = New Size(306, 49)
         Me.Controls.AddRange({btnDownload, btnUpload, btnClear})
@@ -23,9 +24,10 @@ Public Class frmStandalone
         btnClear.Enabled = ComStatus
     End Sub
 
-    ''' <summary>A new download window each time; it restarts the timers when it closes.</summary>
+    ''' <summary>A new download window each time, its report starting as failed; it restarts the timers when it closes.</summary>
     Private Sub Download(ByVal clear As Boolean)
         clearCode = clear
+        downloadDone = False
         StopAllTimers()
         viewDownloadControl = True
         Using window As New frmAscriptDownload

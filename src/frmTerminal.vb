@@ -6,6 +6,7 @@ Public Class frmTerminal
 
     Public Sub New()
         Me.Text = "Terminal"
+        Me.ControlBox = False
         Me.FormBorderStyle = FormBorderStyle.FixedToolWindow
         Me.ClientSize = New Size(320, 198)
         Me.Controls.Add(txtCommand)

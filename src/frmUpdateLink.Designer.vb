@@ -43,7 +43,6 @@ Partial Class frmUpdateLink
         btn1.TabIndex = 7
         btn1.Text = "OK"
         btn1.UseVisualStyleBackColor = False
-        AddHandler btn1.Click, AddressOf Button1_Click
         AddHandler btn1.Click, AddressOf Me.Button1_Click
         '
         'Label1

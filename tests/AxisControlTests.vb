@@ -119,6 +119,21 @@ Public Class AxisControlTests
         Assert.That(Panel.Width, [Is].LessThan(500))
     End Sub
 
+    <Test>
+    Public Sub ExpandedPanelPollingStaysOutOfTheEcho()
+        Main.EchoCommandViewerToolStripMenuItem.PerformClick()
+        Panel.AdvancedControl.PerformClick()
+        Try
+            TestSupport.Raise(CommandEchoForm, "ClrTermWin_Click", EventArgs.Empty)
+            CommanderHIDDriver.Units(0).Reply("EXST=1")
+            Assert.That(TestSupport.WaitFor(Function() Panel.EXSTEnable.Checked), [Is].True)
+            StringAssert.DoesNotContain("EXST", CommandEchoForm.rtbEcho.Text)
+        Finally
+            Panel.AdvancedControl.PerformClick()
+            Main.EchoCommandViewerToolStripMenuItem.PerformClick()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' The soft limit window opens from its button. (The profile builder's button opens
     ''' frmProfileBuilder the same way, but Mono's chart control cannot be created.)

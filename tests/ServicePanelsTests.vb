@@ -56,13 +56,15 @@ Public Class ServicePanelsTests
     Public Sub StandaloneDownloadsUploadsAndClearsProgram()
         Dim folder As String = Main.AppData & Commander_Terminal_VB_NET.My.MySettings.Default.AscriptSettingsLocation
         Directory.CreateDirectory(folder)
-        File.WriteAllLines(folder & "CompileOut.txt", {"Label1:", "X1000", "END"})
+        ' A blank line takes no address: the program's last line is still sent.
+        File.WriteAllLines(folder & "CompileOut.txt", {"Label1:", "", "X1000", "END"})
         Main.StandaloneControlToolStripMenuItem.PerformClick()
         Try
             Assert.That(TestSupport.WaitFor(Function() standaloneControlForm.btnDownload.Enabled), [Is].True)
             Dialogs.Run(Sub() standaloneControlForm.btnDownload.PerformClick())
             Assert.That(TestSupport.WaitFor(Function() Dialogs.Seen("DOWNLOAD SUCCESS!")), [Is].True)
             Assert.That(TestSupport.Held("SA1"), [Is].EqualTo("X1000"))
+            Assert.That(TestSupport.Held("SA2"), [Is].EqualTo("END"))
             Assert.That(File.ReadAllText(folder & "DownloadOut.txt"), [Does].StartWith("DOWNLOAD SUCCESS!"))
             Assert.That(standaloneControlForm.StandaloneTimer.Enabled, [Is].True)
 
@@ -73,6 +75,12 @@ Public Class ServicePanelsTests
             Dialogs.Run(Sub() standaloneControlForm.btnClear.PerformClick())
             Assert.That(TestSupport.WaitFor(Function() Dialogs.Seen("FLASH CLEAR SUCCESS!")), [Is].True)
             Assert.That(TestSupport.Held("SA1"), [Is].Empty)
+
+            ' A later download that fails is reported as failed.
+            File.Delete(folder & "CompileOut.txt")
+            Dialogs.Run(Sub() standaloneControlForm.btnDownload.PerformClick())
+            Assert.That(TestSupport.WaitFor(Function() Dialogs.Seen("File Does Not Exist")), [Is].True)
+            Assert.That(TestSupport.WaitFor(Function() File.ReadAllText(folder & "DownloadOut.txt").StartsWith("DOWNLOAD FAILED!")), [Is].True)
         Finally
             maxLines = 1000
             Main.StandaloneControlToolStripMenuItem.PerformClick()

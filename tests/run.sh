@@ -1,9 +1,9 @@
 #!/usr/bin/env bash
 # Builds the program and its tests, runs the tests under Mono inside Xvfb, and prints
-# "N passed, N failed". Needs mono-complete, xvfb, socat and gcc (see .ci/run).
+# "N passed, N failed". Needs mono-complete, xvfb, socat, gcc and fonts-liberation (see .ci/run).
 set -uo pipefail
 cd "$(dirname "$0")/.."
-export MONO_IOMAP=all
+export MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf"
 dotnet build tests/CommanderTerminalVBNET.Tests.vbproj -nologo -v q || exit 1
 gcc -shared -fPIC -o stubs/ptyshim/ptyshim.so stubs/ptyshim/ptyshim.c -ldl || exit 1
 console="${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe"
