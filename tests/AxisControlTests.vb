@@ -134,10 +134,7 @@ Public Class AxisControlTests
         End Try
     End Sub
 
-    ''' <summary>
-    ''' The soft limit window opens from its button. (The profile builder's button opens
-    ''' frmProfileBuilder the same way, but Mono's chart control cannot be created.)
-    ''' </summary>
+    ''' <summary>The soft limit window opens from its button.</summary>
     <Test>
     Public Sub SoftLimitWindowOpens()
         Dim window As Form = MyProject.Forms.frmSoftlimits
@@ -148,5 +145,22 @@ Public Class AxisControlTests
                                       End Sub)
         Panel.btnSoftLimit.PerformClick()
         Assert.That(opened, [Is].True)
+    End Sub
+
+    ''' <summary>The profile builder draws the speeds it reads and applies a changed one to its axis.</summary>
+    <Test>
+    Public Sub ProfileBuilderDrawsAndAppliesToTheAxis()
+        Dim builder As frmProfileBuilder = MyProject.Forms.frmProfileBuilder
+        Dim drawn As Integer
+        TestSupport.WhenShown(builder, Sub()
+                                           drawn = builder.crtProfile.Series(0).Points.Count
+                                           builder.txtHSPD.Text = "25000"
+                                           TestSupport.Raise(builder, "txtHSPD_KeyDown", New KeyEventArgs(Keys.Enter))
+                                           builder.btnAxis.PerformClick()
+                                           builder.Close()
+                                       End Sub)
+        Panel.btnProfileBuilder.PerformClick()
+        Assert.That(drawn, [Is].EqualTo(24))
+        Assert.That(TestSupport.Held("HSPDX"), [Is].EqualTo("25000"))
     End Sub
 End Class
