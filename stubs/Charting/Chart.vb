@@ -4,7 +4,6 @@
 Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum GradientStyle
-        None
         Center
     End Enum
 
