@@ -34,6 +34,7 @@ Public Class CommanderTest
         PassFailLight.BackColor = Color.Yellow
         CodeSpace.BackColor = Color.Yellow
         SetupCMD()
+        Try
 
         ' Fail is passed ByRef. FailTest only ever sets it to True, so one failed check marks the
         ' whole phase.
@@ -93,6 +94,15 @@ Public Class CommanderTest
             CodeSpace.AppendText(System.Environment.NewLine + "> ")
         End If
 
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            SomeFailed = True
+            Fail = False
+            CodeSpace.SelectionColor = Color.Red
+            CodeSpace.AppendText(System.Environment.NewLine + " * A reply was empty or not a number, please test further *")
+            CodeSpace.AppendText(System.Environment.NewLine)
+            CodeSpace.SelectionColor = Color.Black
+            CodeSpace.AppendText(System.Environment.NewLine + "> ")
+        End Try
         ' SetupCMD runs again so the board ends at the baseline. Outputs and follower links are
         ' off, and HSPD is back to 60000 after the motion loop changed it.
         SetupCMD()
@@ -128,7 +138,7 @@ Public Class CommanderTest
             CodeSpace.SelectionColor = Color.Green
             CodeSpace.AppendText(rplStr)
         Else
-            CodeSpace.Text += " < NO REPLY!"
+            CodeSpace.AppendText(" < NO REPLY!")
         End If
 
     End Sub
@@ -257,7 +267,7 @@ Public Class CommanderTest
         SendCommand("AI1", rplStr)
 
         ' Convert.ToInt64 throws on an empty or non-numeric reply. Such a reply propagates out of
-        ' the test instead of counting as a Fail.
+        ' the test, and btnTest_Click counts it as a Fail.
         rplVal = Convert.ToInt64(rplStr)
         If rplVal > 3200 Then
             PassTest()
