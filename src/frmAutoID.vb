@@ -323,7 +323,14 @@ Public Class frmAutoID
             For j = i + 1 To numberHIDs - 1
                 tempID2 = HidName(j)
 
-                If tempID = tempID2 Then FinishedLoop = False
+                If tempID = tempID2 Then
+                    FinishedLoop = False
+                    If oldCMD(j) Then
+                        AutoRenameCMD(i)
+                    Else
+                        AutoRenameCMD(j)
+                    End If
+                End If
             Next
         Next
     End Sub
