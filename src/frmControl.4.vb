@@ -73,6 +73,7 @@ Partial Public Class frmControl
             pos = CDbl(YTarget.Text) * Direction
             AxStr = "Y" & pos.ToString
             If Naxes > 0 Then
+                Naxes += 1
                 SCmd &= AxStr
                 msg &= ", Y"
             Else
@@ -86,6 +87,7 @@ Partial Public Class frmControl
             pos = CDbl(ZTarget.Text) * Direction
             AxStr = "Z" & pos.ToString
             If Naxes > 0 Then
+                Naxes += 1
                 SCmd &= AxStr
                 msg &= ", Z"
             Else
@@ -99,6 +101,7 @@ Partial Public Class frmControl
             pos = CDbl(UTarget.Text) * Direction
             AxStr = "U" & pos.ToString
             If Naxes > 0 Then
+                Naxes += 1
                 SCmd &= AxStr
                 msg &= ", U"
             Else
@@ -203,6 +206,7 @@ Partial Public Class frmControl
         j1 = CInt((Hspd - Lspd) / (accel / 1000))
         ACCrate.Text = j1.ToString & " P/S/S"
         tmp = "Request deceleration time setting"
+        tmp2 = ""
         Haxis = IndextoAxis(decelidx)
 
         If Haxis <> "" Then tmp2 = " for the " & Haxis & " axis"
