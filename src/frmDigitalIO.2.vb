@@ -320,7 +320,7 @@ DeviceError: '  if an error, then the most likely cause is the device is in use 
             If frmMain.CMDDeviceType = "4EX" Then
                 deviceIO = SendReceiveCommander("AO1")
                 lblPWM1.Text = deviceIO / 1000 & "V"
-                Output = deviceIO / 0.033
+                Output = deviceIO * 0.033
                 ' The slider is clamped to 1 to 99 before assignment, because TrackBar.Value
                 ' throws outside its range.
                 If Output < 1 Then Output = 1
@@ -346,7 +346,7 @@ DeviceError: '  if an error, then the most likely cause is the device is in use 
             If frmMain.CMDDeviceType = "4EX" Then
                 deviceIO = SendReceiveCommander("AO2")
                 lblPWM2.Text = deviceIO / 1000 & "V"
-                Output = deviceIO / 0.033
+                Output = deviceIO * 0.033
                 If Output < 1 Then Output = 1
                 If Output > 99 Then Output = 99
                 PWM2TrackBar.Value = Output
@@ -725,6 +725,11 @@ DeviceError: '  if an error, then the most likely cause is the device is in use 
             End If
 
             ' Check for valid min/max and correct order for the window
+            If Not IsNumeric(SYNMINX.Text) Or Not IsNumeric(SYNMAXX.Text) Then
+                MsgBox("Please enter numeric Sync Window Minimum and Maximum values before enabling the Sync window.")
+                SYNCWOX.Checked = False
+                Exit Sub
+            End If
             Value = SYNMINX.Text
 
             ' make sure the user entered value is within range.
@@ -779,6 +784,11 @@ DeviceError: '  if an error, then the most likely cause is the device is in use 
             End If
 
             ' check for valid min/max order
+            If Not IsNumeric(SYNMINY.Text) Or Not IsNumeric(SYNMAXY.Text) Then
+                MsgBox("Please enter numeric Sync Window Minimum and Maximum values before enabling the Sync window.")
+                SYNCWOY.Checked = False
+                Exit Sub
+            End If
             Value = SYNMINY.Text
 
             ' make sure the user entered value is within range.
