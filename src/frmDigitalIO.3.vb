@@ -35,6 +35,11 @@ Partial Public Class frmDigitalIO
                 SYNCWOZ.Checked = False
                 Exit Sub
             End If
+            If Not IsNumeric(SYNMINZ.Text) Or Not IsNumeric(SYNMAXZ.Text) Then
+                MsgBox("Please enter numeric Sync Window Minimum and Maximum values before enabling the Sync window.")
+                SYNCWOZ.Checked = False
+                Exit Sub
+            End If
             minsyn = CInt(SYNMINZ.Text)
 
             ' A maximum below the minimum is refused. Equal limits were already refused, so a
@@ -79,6 +84,11 @@ Partial Public Class frmDigitalIO
         If SYNCWOU.Checked Then
             If (SYNMAXU.Text = SYNMINU.Text) Or (SYNMAXU.Text = "") Or (SYNMINU.Text = "") Then
                 MsgBox("Please enter the Sync Window Minimum and Maximum before enabling the Sync window.")
+                SYNCWOU.Checked = False
+                Exit Sub
+            End If
+            If Not IsNumeric(SYNMINU.Text) Or Not IsNumeric(SYNMAXU.Text) Then
+                MsgBox("Please enter numeric Sync Window Minimum and Maximum values before enabling the Sync window.")
                 SYNCWOU.Checked = False
                 Exit Sub
             End If
@@ -127,31 +137,39 @@ Partial Public Class frmDigitalIO
     Private Sub SYNMAXX_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYNMAXX.Leave
         Dim maxsyn As Integer
 
-        maxsyn = CInt(SYNMAXX.Text)
-        SyncSet("X", "MAX", maxsyn)
+        If IsNumeric(SYNMAXX.Text) Then
+            maxsyn = CInt(SYNMAXX.Text)
+            SyncSet("X", "MAX", maxsyn)
+        End If
         SYncWindMinMAxFocus = False
     End Sub
 
     Private Sub SYNMAXY_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYNMAXY.Leave
         Dim maxsyn As Integer
 
-        maxsyn = CInt(SYNMAXY.Text)
-        SyncSet("Y", "MAX", maxsyn)
+        If IsNumeric(SYNMAXY.Text) Then
+            maxsyn = CInt(SYNMAXY.Text)
+            SyncSet("Y", "MAX", maxsyn)
+        End If
         SYncWindMinMAxFocus = False
     End Sub
 
     Private Sub SYNMAXZ_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYNMAXZ.Leave
         Dim maxsyn As Integer
 
-        maxsyn = CInt(SYNMAXZ.Text)
-        SyncSet("Z", "MAX", maxsyn)
+        If IsNumeric(SYNMAXZ.Text) Then
+            maxsyn = CInt(SYNMAXZ.Text)
+            SyncSet("Z", "MAX", maxsyn)
+        End If
         SYncWindMinMAxFocus = False
     End Sub
     Private Sub SYNMAXU_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYNMAXU.Leave
         Dim maxsyn As Integer
 
-        maxsyn = CInt(SYNMAXU.Text)
-        SyncSet("U", "MAX", maxsyn)
+        If IsNumeric(SYNMAXU.Text) Then
+            maxsyn = CInt(SYNMAXU.Text)
+            SyncSet("U", "MAX", maxsyn)
+        End If
         SYncWindMinMAxFocus = False
     End Sub
 
@@ -171,32 +189,40 @@ Partial Public Class frmDigitalIO
     Private Sub SYNMINX_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYNMINX.Leave
         Dim minsyn As Integer
 
-        minsyn = CInt(SYNMINX.Text)
-        SyncSet("X", "MIN", minsyn)
+        If IsNumeric(SYNMINX.Text) Then
+            minsyn = CInt(SYNMINX.Text)
+            SyncSet("X", "MIN", minsyn)
+        End If
         SYncWindMinMAxFocus = False
     End Sub
 
     Private Sub SYNMINY_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYNMINY.Leave
         Dim minsyn As Integer
 
-        minsyn = CInt(SYNMINY.Text)
-        SyncSet("Y", "MIN", minsyn)
+        If IsNumeric(SYNMINY.Text) Then
+            minsyn = CInt(SYNMINY.Text)
+            SyncSet("Y", "MIN", minsyn)
+        End If
         SYncWindMinMAxFocus = False
     End Sub
 
     Private Sub SYNMINZ_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYNMINZ.Leave
         Dim minsyn As Integer
 
-        minsyn = CInt(SYNMINZ.Text)
-        SyncSet("Z", "MIN", minsyn)
+        If IsNumeric(SYNMINZ.Text) Then
+            minsyn = CInt(SYNMINZ.Text)
+            SyncSet("Z", "MIN", minsyn)
+        End If
         SYncWindMinMAxFocus = False
     End Sub
 
     Private Sub SYNMINU_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYNMINU.Leave
         Dim minsyn As Integer
 
-        minsyn = CInt(SYNMINU.Text)
-        SyncSet("U", "MIN", minsyn)
+        If IsNumeric(SYNMINU.Text) Then
+            minsyn = CInt(SYNMINU.Text)
+            SyncSet("U", "MIN", minsyn)
+        End If
         SYncWindMinMAxFocus = False
     End Sub
     ''' <summary>
