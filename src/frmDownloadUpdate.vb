@@ -21,8 +21,17 @@ Public Class frmDownloadUpdate
     Private Sub frmDownloadUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim wc As New System.Net.WebClient
         Dim localVersion = My.Application.Info.Version.ToString
-        Dim onlineVersion = wc.DownloadString(My.Settings.UpdateLink & "Version.txt")
-        Dim DownloadNews = wc.DownloadString(My.Settings.UpdateLink & "InfoNewUpdate.txt")
+        Dim onlineVersion As String = ""
+        Dim DownloadNews As String = ""
+        Try
+            onlineVersion = wc.DownloadString(My.Settings.UpdateLink & "Version.txt")
+            DownloadNews = wc.DownloadString(My.Settings.UpdateLink & "InfoNewUpdate.txt")
+        Catch ex As WebException
+            btnCancel.Enabled = False
+            Me.grpDownload.Visible = False
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         btnCancel.Enabled = False
         If localVersion = onlineVersion Then  'Kein Update vorhanden
 
@@ -81,6 +90,7 @@ Public Class frmDownloadUpdate
         End If
         Dim wr As WebResponse = WebRequest.Create(link).GetResponse
         fileSize = CInt(wr.ContentLength)
+        wr.Close()
         fileSize /= 1024
         ProgressBar1.Maximum = fileSize
         lblFileSize.Text = fileSize & " KB"
