@@ -1,6 +1,7 @@
 Imports Commander_Terminal_VB_NET.CommanderModule
 Imports System.Drawing.Color
 Imports System.IO.Ports
+Imports System.Text.RegularExpressions
 
 Public Class frmMain
     ''' <summary>
@@ -524,7 +525,7 @@ Public Class frmMain
             Try
                 ' The False argument turns off byte order mark detection, so the file is read with
                 ' the reader's default encoding.
-                Dim objReader As New IO.StreamReader(SettingsOpenDialog.FileName, False)
+                Using objReader As New IO.StreamReader(SettingsOpenDialog.FileName, False)
                 ' Each saved line has the form NAME=reply, as written by the settings save
                 ' handler, and is sent back to the controller unchanged. For example, a saved line
                 ' "POLX=3" is sent as the command "POLX=3".
@@ -542,7 +543,9 @@ Public Class frmMain
                         SendReceiveCommander(fileReader)
                     End If
                 Loop
+                End Using
             Catch Ex As Exception
+                MsgBox("Settings could not be fully loaded: " & Ex.Message, MsgBoxStyle.Exclamation)
             End Try
         End If
     End Sub
@@ -555,7 +558,7 @@ Public Class frmMain
         SettingsOpenDialog.Filter = "CMD-4CR Layout (*.set)|*.set"
         If (SettingsOpenDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             Try
-                Dim objReader As New IO.StreamReader(SettingsOpenDialog.FileName, False)
+                Using objReader As New IO.StreamReader(SettingsOpenDialog.FileName, False)
                 checkfilename = objReader.ReadLine()
                 ' An empty first line counts as Nothing here too, so a file starting with a blank
                 ' line loads no panels at all.
@@ -564,7 +567,7 @@ Public Class frmMain
                 End If
                 ' The layout file holds two lines per panel, Top then Left, in this fixed order:
                 ' digital IO, motor status, analog IO, configurable IO, axis control, encoder
-                ' status, buffer control, pulse generator, standalone, joystick. A Top of -1 marks
+                ' status, buffer control, pulse generator, standalone, joystick, soft limit status. A Top of -1 marks
                 ' the panel as hidden, and the Left line that follows it is read and ignored.
                 fileReader = CLng(checkfilename)
                 ' For example, lines "-1", "-1", "120", "40" keep digital IO hidden and place
@@ -759,7 +762,30 @@ Public Class frmMain
                     joystickControlForm.BringToFront()
                     JoystickControlToolStripMenuItem.Checked = True
                 End If
+
+                checkfilename = objReader.ReadLine()
+                If Not checkfilename = Nothing Then
+                    fileReader = CLng(checkfilename)
+                    If fileReader = -1 Then
+                        checkfilename = objReader.ReadLine()
+                        viewSoftLimitStatus = False
+                    Else
+                        viewSoftLimitStatus = True
+                        softLimitStatusForm.Top = fileReader
+                        checkfilename = objReader.ReadLine()
+                        fileReader = CLng(checkfilename)
+                        softLimitStatusForm.Left = fileReader
+                        softLimitStatusForm.TopLevel = False
+                        Me.Controls.Add(softLimitStatusForm)
+                        softLimitStatusForm.Show()
+                        softLimitStatusForm.BringToFront()
+                        SoftLimitStatusToolStripMenuItem.Checked = True
+                        motorStatusForm.btnSoftLimitStatus.BackColor = System.Drawing.Color.LightGreen
+                    End If
+                End If
+                End Using
             Catch ex As Exception
+                MsgBox("Layout could not be fully loaded: " & ex.Message, MsgBoxStyle.Exclamation)
             End Try
         End If
 
@@ -781,7 +807,7 @@ Public Class frmMain
         Try
             ' The False argument means overwrite rather than append; an existing file with the
             ' chosen name is replaced.
-            Dim objReader As New IO.StreamWriter(SettingsSaveDialog.FileName, False)
+            Using objReader As New IO.StreamWriter(SettingsSaveDialog.FileName, False)
             'BOOTPARAMS(for POLarities)
             filename = "IOP"
             fileReader = SendReceiveCommander(filename)
@@ -1156,11 +1182,13 @@ Public Class frmMain
             objReader.WriteLine(filename)
 
             ' Closing the writer flushes its buffer to disk. If any query throws before this
-            ' point, the Catch skips the close, and only what was already flushed reaches the
-            ' file.
+            ' point, leaving the Using block still closes the writer, so what was written so far
+            ' reaches the file.
             objReader.Close()
             objReader.Dispose()
+            End Using
         Catch Ex As Exception
+            MsgBox("Settings could not be fully saved: " & Ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
@@ -1847,10 +1875,10 @@ Public Class frmMain
 
                     ' The local version is built as Major.Minor followed directly by the letter,
                     ' with no dot before the letter. For example, version 1.4 with "a" gives
-                    ' "1.4a". This text is compared as a string with the downloaded Version.txt
-                    ' content, and the update bar appears only when the remote text sorts after
-                    ' the local one.
-                    If (My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor.ToString & CStr(GUILetterVersion)) < inet Then
+                    ' "1.4a". This text is compared with the downloaded Version.txt content,
+                    ' major and minor as numbers and then the letter, and the update bar appears
+                    ' only when the remote version is newer than the local one.
+                    If RemoteVersionIsNewer(My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor.ToString & CStr(GUILetterVersion), inet) Then
                         btnUpdateDirect.Text = " An update is Available  -  New Version is: " & inet & "      Click to update now. "
                         btnUpdateDirect.Visible = True
                         btnUpdateLater.Visible = True
@@ -1879,5 +1907,15 @@ Public Class frmMain
             IO.Directory.CreateDirectory(Directotory)
         End If
     End Sub
+
+    Private Function RemoteVersionIsNewer(localText As String, remoteText As String) As Boolean
+        Dim l As Match = Regex.Match(localText.Trim(), "^(\d+)\.(\d+)(.*)$")
+        Dim r As Match = Regex.Match(remoteText.Trim(), "^(\d+)\.(\d+)(.*)$")
+        If Not (l.Success And r.Success) Then Return String.CompareOrdinal(localText.Trim(), remoteText.Trim()) < 0
+        Dim cmp As Integer = Long.Parse(r.Groups(1).Value).CompareTo(Long.Parse(l.Groups(1).Value))
+        If cmp = 0 Then cmp = Long.Parse(r.Groups(2).Value).CompareTo(Long.Parse(l.Groups(2).Value))
+        If cmp = 0 Then cmp = String.CompareOrdinal(r.Groups(3).Value, l.Groups(3).Value)
+        Return cmp > 0
+    End Function
 
 End Class
