@@ -34,6 +34,7 @@ Public Class frmMySettings
             sWriter.Close()
         Catch ex As Exception
             ' Any write failure closes the form, including the call made while loading it.
+            MsgBox("Settings.txt could not be written: " & ex.Message, MsgBoxStyle.Exclamation)
             Me.Close()
         End Try
     End Sub
