@@ -121,7 +121,7 @@ Public Class frmProfileBuilder
         Dim FirstLetter, Letters As String
         CommandLocal = Command & Axis
         ReplyLocal = SendReceiveCommander(CommandLocal)
-        FirstLetter = ReplyLocal.Substring(0)
+        FirstLetter = Strings.Left(ReplyLocal, 1)
         If FirstLetter = "?" Then MsgBox(ReplyLocal & "   " & CommandLocal & "     " & Axis)
         Letters = (CommandLocal.Substring(0, 2))
         ' Jerk values take no part in this fallback; btnGlobal writes them per axis only.
@@ -141,7 +141,7 @@ Public Class frmProfileBuilder
         Dim FirstLetter As String
         CommandLocal = Command
         ReplyLocal = SendReceiveCommander(CommandLocal)
-        FirstLetter = ReplyLocal.Substring(0)
+        FirstLetter = Strings.Left(ReplyLocal, 1)
         If FirstLetter = "?" Then MsgBox(ReplyLocal & "   " & CommandLocal & "     " & Axis)
         Reply = ReplyLocal
     End Sub
@@ -211,7 +211,7 @@ Public Class frmProfileBuilder
         ' Peak speed if the whole distance is spent ramping up and straight back down. With
         ' Distance 1000, LSPD 100 and ACC = DEC = 500 ms this is 2 × (1000 − 100) / 1 + 100 = 1900
         ' pps.
-        MaxSpeed = Int(2 * (Distance - ConDistLocal) / ((ACC + DEC) / 1000) + LSPD) ' is used even if In mode is constant speed
+        If (ACC + DEC) > 0 Then MaxSpeed = Int(2 * (Distance - ConDistLocal) / ((ACC + DEC) / 1000) + LSPD) Else MaxSpeed = HSPD ' is used even if In mode is constant speed
         If ConSPD = True Then
             SPD = LSPD
         Else
@@ -233,8 +233,8 @@ Public Class frmProfileBuilder
         ' Acceleration rises over SACC, stays flat over LACC and falls over SACC, which adds AMax
         ' × (LACC + SACC) to the speed. This is therefore the peak slope that reaches SPD within
         ' the ramp time.
-        AMax = (SPD - LSPD) / (LACC + SACC)
-        DMax = (SPD - LSPD) / (LDEC + SDEC)
+        If (LACC + SACC) > 0 Then AMax = (SPD - LSPD) / (LACC + SACC) Else AMax = 0
+        If (LDEC + SDEC) > 0 Then DMax = (SPD - LSPD) / (LDEC + SDEC) Else DMax = 0
 
         lblDECactual.Text = Convert.ToString(DEC & "ms")
 
@@ -474,7 +474,11 @@ Public Class frmProfileBuilder
 
         ' The value is parsed as Int64 so entries past the Integer range are clamped instead of
         ' overflowing. For distance, 3000000000 becomes 2147483647.
-        Dim localNum = Convert.ToInt64(Value)
+        Dim localNum As Long
+        If Not Long.TryParse(Value, localNum) Then
+            MessageBox.Show("Input must be a whole number", "Invalid input", MessageBoxButtons.OK)
+            Return 0
+        End If
         If localNum < Low Then
             Return Low
         ElseIf localNum > High Then
@@ -489,7 +493,11 @@ Public Class frmProfileBuilder
             Return 0
         End If
 
-        Dim localNum = Convert.ToInt32(Value)
+        Dim localNum As Integer
+        If Not Integer.TryParse(Value, localNum) Then
+            MessageBox.Show("Input must be a whole number", "Invalid input", MessageBoxButtons.OK)
+            Return 0
+        End If
         ' A negative entry is taken as its magnitude, so −500 becomes 500, and is then capped at
         ' Max.
         If localNum < 0 Then localNum = localNum * -1
@@ -611,14 +619,16 @@ Public Class frmProfileBuilder
         WriteToCommander("DECY=0", Dummy)
         WriteToCommander("DECZ=0", Dummy)
         WriteToCommander("DECU=0", Dummy)
-        WriteToCommander("JKAX" & "=" & JKA, Dummy)
-        WriteToCommander("JKAY" & "=" & JKA, Dummy)
-        WriteToCommander("JKAZ" & "=" & JKA, Dummy)
-        WriteToCommander("JKAU" & "=" & JKA, Dummy)
-        WriteToCommander("JKDX" & "=" & JKD, Dummy)
-        WriteToCommander("JKDY" & "=" & JKD, Dummy)
-        WriteToCommander("JKDZ" & "=" & JKD, Dummy)
-        WriteToCommander("JKDU" & "=" & JKD, Dummy)
+        If frmMain.CMDFirmwareVerNum > 200 Then
+            WriteToCommander("JKAX" & "=" & JKA, Dummy)
+            WriteToCommander("JKAY" & "=" & JKA, Dummy)
+            WriteToCommander("JKAZ" & "=" & JKA, Dummy)
+            WriteToCommander("JKAU" & "=" & JKA, Dummy)
+            WriteToCommander("JKDX" & "=" & JKD, Dummy)
+            WriteToCommander("JKDY" & "=" & JKD, Dummy)
+            WriteToCommander("JKDZ" & "=" & JKD, Dummy)
+            WriteToCommander("JKDU" & "=" & JKD, Dummy)
+        End If
         WriteToCommander("STORE", Dummy)
     End Sub
     Private Sub btnTestn_Click(sender As Object, e As EventArgs) Handles btnTestn.Click
