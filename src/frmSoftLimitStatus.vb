@@ -15,6 +15,7 @@ Public Class frmSoftLimitStatus
 
         Dim nlim, plim, stopType, sourceSL As Integer
 
+        Try
         ' All four axes are read once here, enabled or not. The timer then only refreshes axes
         ' whose limits are on.
         GetValuesfromCommander("X", nlim, plim, stopType, sourceSL)
@@ -42,6 +43,10 @@ Public Class frmSoftLimitStatus
         uSLp.Text = plim
         If (stopType = 0) Then lblStopU.Text = "Immediate" Else lblStopU.Text = "Decelerate"
         If (sourceSL = 0) Then lblSourceU.Text = "Pulse out" Else lblSourceU.Text = "Encoder in"
+
+        Catch ex As Exception
+            ' A reply that cannot be converted leaves the remaining values unread; the timer still starts.
+        End Try
 
         TimerStep = 0
         SoftLimitStatusTimer.Enabled = True
