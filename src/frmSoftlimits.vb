@@ -225,7 +225,11 @@ Public Class frmSoftlimits
         If e.KeyCode = Keys.Enter Then
             ' The text is converted to Int64 here. LostFocus also writes, so pressing Enter and
             ' then leaving the box sends the limit twice.
-            SFLN = txtSFLN.Text
+            Try
+                SFLN = txtSFLN.Text
+            Catch ex As InvalidCastException
+                Exit Sub
+            End Try
             WriteToCommander("SFLN" & Axis & "=" & SFLN, Reply)
         End If
     End Sub
@@ -233,7 +237,11 @@ Public Class frmSoftlimits
     ' Negative limit is written when the textbox loses focus 
     Private Sub txtSFLN_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSFLN.LostFocus
         Dim Reply = ""
-        SFLN = txtSFLN.Text
+        Try
+            SFLN = txtSFLN.Text
+        Catch ex As InvalidCastException
+            Exit Sub
+        End Try
         WriteToCommander("SFLN" & Axis & "=" & SFLN, Reply)
     End Sub
 
@@ -241,7 +249,11 @@ Public Class frmSoftlimits
     Private Sub txtSFLP_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSFLP.KeyDown
         Dim Reply = ""
         If e.KeyCode = Keys.Enter Then
-            SFLP = txtSFLP.Text
+            Try
+                SFLP = txtSFLP.Text
+            Catch ex As InvalidCastException
+                Exit Sub
+            End Try
             WriteToCommander("SFLP" & Axis & "=" & SFLP, Reply)
         End If
     End Sub
@@ -249,7 +261,11 @@ Public Class frmSoftlimits
     ' Positive limit is written when the textbox loses focus 
     Private Sub txtSFLP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSFLP.LostFocus
         Dim Reply = ""
-        SFLP = txtSFLP.Text
+        Try
+            SFLP = txtSFLP.Text
+        Catch ex As InvalidCastException
+            Exit Sub
+        End Try
         WriteToCommander("SFLP" & Axis & "=" & SFLP, Reply)
     End Sub
 
