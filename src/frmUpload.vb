@@ -63,6 +63,16 @@ Public Class frmUpload
         ' Reads stored lines by index with the commands SA0, SA1 and so on, up to maxLines
         ' inclusive.
         For a As Double = 0 To maxLines
+            If BackgroundWorkerUpload.CancellationPending Then
+                e.Cancel = True
+                Try
+                    sw.Close()
+                    sw.Dispose()
+                Catch ex As Exception
+                End Try
+                frmMain.CMDEcho = True
+                Exit Sub
+            End If
             comTxt = "SA" & a
             UpdateLabel(labStep, comTxt)
             resp = SendReceiveCommander(comTxt)
