@@ -154,6 +154,15 @@ Public Class AxisControlTests
         Dim drawn As Integer
         TestSupport.WhenShown(builder, Sub()
                                            drawn = builder.crtProfile.Series(0).Points.Count
+                                           Dim acc As String = builder.txtACC.Text, dec As String = builder.txtDEC.Text
+                                           builder.txtACC.Text = "0"
+                                           TestSupport.Raise(builder, "txtACC_KeyDown", New KeyEventArgs(Keys.Enter))
+                                           builder.txtACC.Text = acc
+                                           TestSupport.Raise(builder, "txtACC_KeyDown", New KeyEventArgs(Keys.Enter))
+                                           builder.txtDEC.Text = dec
+                                           TestSupport.Raise(builder, "txtDEC_KeyDown", New KeyEventArgs(Keys.Enter))
+                                           builder.txtHSPD.Text = "25,000"
+                                           TestSupport.Raise(builder, "txtHSPD_KeyDown", New KeyEventArgs(Keys.Enter))
                                            builder.txtHSPD.Text = "25000"
                                            TestSupport.Raise(builder, "txtHSPD_KeyDown", New KeyEventArgs(Keys.Enter))
                                            builder.btnAxis.PerformClick()

@@ -36,11 +36,14 @@ Public Class MainWindowJobsTests
         IO.File.Delete(file)
         Main.DigitalIOToolStripMenuItem.PerformClick()
         Main.MotorStatusToolStripMenuItem.PerformClick()
+        Main.SoftLimitStatusToolStripMenuItem.PerformClick()
         digitalIOForm.Top = 120 : digitalIOForm.Left = 40
         motorStatusForm.Top = 200 : motorStatusForm.Left = 300
+        softLimitStatusForm.Top = 400 : softLimitStatusForm.Left = 500
         Dialogs.Run(Sub() Main.LayoutToolStripMenuItem1.PerformClick(), file)
         Main.DigitalIOToolStripMenuItem.PerformClick()
         Main.MotorStatusToolStripMenuItem.PerformClick()
+        Main.SoftLimitStatusToolStripMenuItem.PerformClick()
         Assert.That(Main.Controls.Contains(digitalIOForm), [Is].False)
 
         Dialogs.Run(Sub() Main.LayoutToolStripMenuItem.PerformClick(), file)
@@ -48,8 +51,10 @@ Public Class MainWindowJobsTests
         Assert.That(digitalIOForm.Location, [Is].EqualTo(New Drawing.Point(40, 120)))
         Assert.That(motorStatusForm.Location, [Is].EqualTo(New Drawing.Point(300, 200)))
         Assert.That(Main.DigitalIOToolStripMenuItem.Checked And motorStatusForm.TimerMST.Enabled, [Is].True)
+        Assert.That(Main.Controls.Contains(softLimitStatusForm) AndAlso softLimitStatusForm.Location = New Drawing.Point(500, 400), [Is].True)
         Main.DigitalIOToolStripMenuItem.PerformClick()
         Main.MotorStatusToolStripMenuItem.PerformClick()
+        Main.SoftLimitStatusToolStripMenuItem.PerformClick()
     End Sub
 
     <Test>

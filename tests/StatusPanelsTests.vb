@@ -71,6 +71,8 @@ Public Class StatusPanelsTests
         Main.SoftLimitStatusToolStripMenuItem.PerformClick()
         Try
             TestSupport.WhenShown(setup, Sub()
+                                             setup.txtSFLN.Text = ""
+                                             TestSupport.Raise(setup, "txtSFLN_LostFocus", EventArgs.Empty)
                                              setup.txtSFLP.Text = "5000"
                                              TestSupport.Raise(setup, "txtSFLP_KeyDown", New KeyEventArgs(Keys.Enter))
                                              setup.Close()
@@ -96,6 +98,24 @@ Public Class StatusPanelsTests
             digitalIOForm.PWM1TrackBar.Value = 50
             TestSupport.Raise(digitalIOForm, "PWM1TrackBar_Scroll", EventArgs.Empty)
             Assert.That(TestSupport.Held("PWM1"), [Is].EqualTo("50"))
+        Finally
+            Main.DigitalIOToolStripMenuItem.PerformClick()
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub SyncWindowLimitsThatAreNotNumbersAreNotSent()
+        Main.DigitalIOToolStripMenuItem.PerformClick()
+        Try
+            digitalIOForm.SYNMAXX.Text = ""
+            digitalIOForm.SYncWindMinMAxFocus = True
+            TestSupport.Raise(digitalIOForm, "SYNMAXX_Leave", EventArgs.Empty)
+            Assert.That(digitalIOForm.SYncWindMinMAxFocus, [Is].False)
+            digitalIOForm.SYNMINX.Text = "1O0"
+            digitalIOForm.SYNMAXX.Text = "500"
+            Dim shown As List(Of String) = Dialogs.Run(Sub() digitalIOForm.SYNCWOX.Checked = True)
+            Assert.That(shown, [Is].EqualTo({"Please enter numeric Sync Window Minimum and Maximum values before enabling the Sync window."}))
+            Assert.That(digitalIOForm.SYNCWOX.Checked, [Is].False)
         Finally
             Main.DigitalIOToolStripMenuItem.PerformClick()
         End Try

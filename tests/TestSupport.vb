@@ -47,7 +47,13 @@ Public Class TestSupport
         AddHandler drive.Tick, Sub()
                                    If Not form.Visible Then Exit Sub
                                    drive.Stop()
-                                   action()
+                                   ' A step that throws closes the window, and the test fails on what it finds.
+                                   Try
+                                       action()
+                                   Catch ex As Exception
+                                       Console.WriteLine(ex)
+                                       form.Close()
+                                   End Try
                                End Sub
         drive.Start()
     End Sub

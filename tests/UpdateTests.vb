@@ -74,6 +74,20 @@ Public Class UpdateTests
     End Sub
 
     <Test>
+    Public Sub UnreachableUpdateServerIsReported()
+        Dim served As String = MySettings.Default.UpdateLink
+        MySettings.Default.UpdateLink = "http://127.0.0.1:1/"
+        Main.OnlineBol = True
+        Dim update As frmDownloadUpdate = MyProject.Forms.frmDownloadUpdate
+        TestSupport.WhenShown(update, Sub() update.Close())
+        Try
+            Assert.That(Dialogs.Run(Sub() Main.btnUpdate.PerformClick()).Count, [Is].EqualTo(1))
+        Finally
+            MySettings.Default.UpdateLink = served
+        End Try
+    End Sub
+
+    <Test>
     Public Sub AboutOpensAndVersionHistoryShowsServedHistory()
         Main.OnlineBol = True
         Main.AboutToolStripMenuItem1.PerformClick()
