@@ -792,9 +792,9 @@ Public Class frmMain
     End Sub
 
     Private Sub SettingsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem1.Click
-        Dim fileReader As String
+        Dim reply As String
         Dim filetime As String
-        Dim filename As String
+        Dim setting As String
         ' Twelve digits (two each for year, month, day, hour, minute and second) keep default file
         ' names unique and sortable by time.
         filetime = System.DateTime.Now.ToString("yyMMddHHmmss")
@@ -807,385 +807,385 @@ Public Class frmMain
         Try
             ' The False argument means overwrite rather than append; an existing file with the
             ' chosen name is replaced.
-            Using objReader As New IO.StreamWriter(SettingsSaveDialog.FileName, False)
+            Using objWriter As New IO.StreamWriter(SettingsSaveDialog.FileName, False)
             'BOOTPARAMS(for POLarities)
-            filename = "IOP"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "IOP"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "IOBOOT"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "IOBOOT"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "EOBOOT"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "EOBOOT"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "POLX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "POLX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "POLY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "POLY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "POLZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "POLZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "POLU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "POLU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
             'bootdefaults
-            filename = "DOBOOT"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "DOBOOT"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "DOP"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "DOP"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
             'Inputs
-            filename = "DIP"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "DIP"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
             'SoftLimits (MAN)
-            filename = "SLRX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLRX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLTX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLTX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLEX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLEX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLAX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLAX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLRY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLRY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLTY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLTY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLEY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLEY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLAY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLAY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLRZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLRZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLTZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLTZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLEZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLEZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLAZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLAZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLRU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLRU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLTU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLTU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLEU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLEU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLAU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLAU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
 
             'Manual Button skips
-            filename = "MPMX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPMX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPDX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPDX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPEX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPEX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPMY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPMY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPDY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPDY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPEY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPEY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPMZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPMZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPDZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPDZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPEZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPEZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPMU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPMU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPDU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPDU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "MPEU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "MPEU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
             'Load values at bootup
-            filename = "SLOAD0"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLOAD0"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLOAD1"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLOAD1"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLOAD2"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLOAD2"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SLOAD3"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SLOAD3"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
             'External Drive PCL setting
-            filename = "EXST"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "EXST"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "EINT"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "EINT"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
 
-            filename = "ERCPX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCPX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCPY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCPY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCPZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCPZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCPU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCPU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCDX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCDX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCDY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCDY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCDZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCDZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCDU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCDU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "ERCU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "ERCU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
             'Input Tolerance of Motor Ready
-            filename = "INPX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "INPX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "INPY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "INPY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "INPZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "INPZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "INPU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "INPU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
             'Manual External Speed Drive ELER 
-            filename = "SDEX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SDEX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SDEY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SDEY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SDEZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SDEZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SDEU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SDEU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
             'Manual Close loop External driver setting	(RCM)
 
-            filename = "SDCX"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SDCX"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SDCY"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SDCY"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SDCZ"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SDCZ"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
-            filename = "SDCU"
-            fileReader = SendReceiveCommander(filename)
-            filename = (filename & "=" & fileReader)
-            objReader.WriteLine(filename)
+            setting = "SDCU"
+            reply = SendReceiveCommander(setting)
+            setting = (setting & "=" & reply)
+            objWriter.WriteLine(setting)
 
             ' Closing the writer flushes its buffer to disk. If any query throws before this
             ' point, leaving the Using block still closes the writer, so what was written so far
             ' reaches the file.
-            objReader.Close()
-            objReader.Dispose()
+            objWriter.Close()
+            objWriter.Dispose()
             End Using
         Catch Ex As Exception
             MsgBox("Settings could not be fully saved: " & Ex.Message, MsgBoxStyle.Exclamation)
@@ -1195,7 +1195,7 @@ Public Class frmMain
 
     Private Sub LayoutToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles LayoutToolStripMenuItem1.Click
         Dim filetime As String
-        Dim filename As String
+        Dim position As String
         filetime = System.DateTime.Now.ToString("yyMMddHHmmss")
         SettingsSaveDialog.InitialDirectory = (AppData & My.Settings.CMDlayoutLocation)
         SettingsSaveDialog.FileName = ("CMD-4CR_SoftwareLayout_" & filetime & ".set")
@@ -1204,133 +1204,133 @@ Public Class frmMain
             Exit Sub
         End If
         Try
-            Dim objReader As New IO.StreamWriter(SettingsSaveDialog.FileName, False)
+            Dim objWriter As New IO.StreamWriter(SettingsSaveDialog.FileName, False)
             ' Each panel writes exactly two lines, Top then Left, or "-1" twice when hidden. The
             ' layout loader reads pairs in this same order, so adding or moving a panel here means
             ' changing the loader to match.
             If viewDigitalIO = True Then
-                filename = CStr(digitalIOForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(digitalIOForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(digitalIOForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(digitalIOForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
             If viewMotorStatus = True Then
-                filename = CStr(motorStatusForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(motorStatusForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(motorStatusForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(motorStatusForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
             If viewAnalogIO = True Then
-                filename = CStr(analogIOForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(analogIOForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(analogIOForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(analogIOForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
             If viewConfigurableIO = True Then
-                filename = CStr(configurableIOForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(configurableIOForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(configurableIOForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(configurableIOForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
             If viewMotorControl = True Then
-                filename = CStr(motorControlForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(motorControlForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(motorControlForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(motorControlForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
             If viewEncoderStatus = True Then
-                filename = CStr(encoderStatusForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(encoderStatusForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(encoderStatusForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(encoderStatusForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
             If viewBufferControl = True Then
-                filename = CStr(bufferControlForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(bufferControlForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(bufferControlForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(bufferControlForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
             If viewPulsarControl = True Then
-                filename = CStr(pulsarControlForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(pulsarControlForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(pulsarControlForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(pulsarControlForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
             If viewStandaloneControl = True Then
-                filename = CStr(standaloneControlForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(standaloneControlForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(standaloneControlForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(standaloneControlForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
             If viewJoystickControl = True Then
-                filename = CStr(joystickControlForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(joystickControlForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(joystickControlForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(joystickControlForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
             If viewSoftLimitStatus = True Then
-                filename = CStr(softLimitStatusForm.Top)
-                objReader.WriteLine(filename)
-                filename = CStr(softLimitStatusForm.Left)
-                objReader.WriteLine(filename)
+                position = CStr(softLimitStatusForm.Top)
+                objWriter.WriteLine(position)
+                position = CStr(softLimitStatusForm.Left)
+                objWriter.WriteLine(position)
             Else
-                filename = "-1"
-                objReader.WriteLine(filename)
-                objReader.WriteLine(filename)
+                position = "-1"
+                objWriter.WriteLine(position)
+                objWriter.WriteLine(position)
             End If
 
-            objReader.Close()
-            objReader.Dispose()
+            objWriter.Close()
+            objWriter.Dispose()
         Catch Ex As Exception
         End Try
 
