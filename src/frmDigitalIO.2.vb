@@ -107,7 +107,7 @@ Partial Public Class frmDigitalIO
             SendReceiveCommander("PWM1=99")
             PWMreply = SendReceiveCommander("PWM1")
         End If
-        ' CMD-003 Update the PWM slider bar here for external changes
+        ' Update the PWM slider bar here for external changes
         If frmMain.CMDDeviceType = "4EX" Then
             ' The slider percentage is scaled to millivolts for the 4EX display. For example, 99 /
             ' 0.033 = 3000 mV, shown as "3V", and 50 gives about 1515 mV, shown as "1.52V".
@@ -316,7 +316,7 @@ DeviceError: '  if an error, then the most likely cause is the device is in use 
             End If
 
             ' Get the PWM1 value coarse setting, and set the record to match
-            ' CMD-003 Get the PWM1 value coarse setting, and set the record to match, also for the 4EX AO (0 to 5V)
+            ' Get the PWM1 value coarse setting, and set the record to match, also for the 4EX AO (0 to 5V)
             If frmMain.CMDDeviceType = "4EX" Then
                 deviceIO = SendReceiveCommander("AO1")
                 lblPWM1.Text = deviceIO / 1000 & "V"
@@ -342,7 +342,7 @@ DeviceError: '  if an error, then the most likely cause is the device is in use 
             End If
 
             ' Get the PWM2 value setting and set the record to match
-            ' CMD-003 Get the PWM2 value setting, and set the record to match, also for the 4EX AO (0 to 5V)
+            ' Get the PWM2 value setting, and set the record to match, also for the 4EX AO (0 to 5V)
             If frmMain.CMDDeviceType = "4EX" Then
                 deviceIO = SendReceiveCommander("AO2")
                 lblPWM2.Text = deviceIO / 1000 & "V"

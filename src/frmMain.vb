@@ -43,7 +43,7 @@ Public Class frmMain
     Public Property AppData As String = Environment.GetFolderPath(Environment.SpecialFolder.CommonDocuments)
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Port names are taken once at load; ResetCommButton reads them again later.
         Dim availableports() As String = SerialPort.GetPortNames
         Dim iPortIndex As Integer
@@ -439,7 +439,7 @@ Public Class frmMain
             CMDaddress = "ID"
             CMDDeviceID = SendReceiveCommander(CMDaddress)
             If InStr(CMDDeviceID, "CMD-4CR") = 1 Then
-                ' The image file is looked up under the image folder that Form1_Load creates, and
+                ' The image file is looked up under the image folder that frmMain_Load creates, and
                 ' it must exist there.
                 Me.BackgroundImage = System.Drawing.Image.FromFile(AppData & My.Settings.CMDimageLocation & My.Settings.Background4CRimage)
                 CMDDeviceType = "4CR"

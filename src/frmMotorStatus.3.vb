@@ -680,10 +680,7 @@ L0:
         SendReceiveCommander("SDEU=" & (newval))
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause binds this to btnSoftLimitSet despite the method name.
-    ''' </summary>
-    Private Sub btnSoftLimit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSoftLimitSet.Click
+    Private Sub btnSoftLimitSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSoftLimitSet.Click
         ' Modal: this handler returns only after frmSoftlimits closes.
         frmSoftlimits.ShowDialog()
     End Sub

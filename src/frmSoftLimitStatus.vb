@@ -6,7 +6,7 @@ Public Class frmSoftLimitStatus
     Public ErrorHasFocus As Boolean = False
     Public AttemptHasFocus As Boolean = False
 
-    Private Sub frmEncoder_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSoftLimitStatus_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' Command echo is turned off while the initial values are read, unless CMDtimerEcho asks
         ' for it.
         If (frmMain.CMDtimerEcho = False) Then
