@@ -14,7 +14,7 @@ Public Class frmHistory
             End Try
             ' The file arrives with bare line feeds, and a multiline TextBox breaks lines only on
             ' CR LF.
-            s = s.Replace(Chr(10), vbCrLf)
+            s = s.Replace(vbLf, vbCrLf)
             TextBox1.Text = s
         End If
     End Sub

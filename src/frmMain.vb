@@ -1878,7 +1878,7 @@ Public Class frmMain
                     ' "1.4a". This text is compared with the downloaded Version.txt content,
                     ' major and minor as numbers and then the letter, and the update bar appears
                     ' only when the remote version is newer than the local one.
-                    If RemoteVersionIsNewer(My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor.ToString & CStr(GUILetterVersion), inet) Then
+                    If RemoteVersionIsNewer(My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor.ToString & GUILetterVersion, inet) Then
                         btnUpdateDirect.Text = " An update is Available  -  New Version is: " & inet & "      Click to update now. "
                         btnUpdateDirect.Visible = True
                         btnUpdateLater.Visible = True

@@ -222,21 +222,21 @@ Public Class frmProfileBuilder
             End If
         End If
         ' Shows the peak actually reached, which is HSPD capped at MaxSpeed.
-        lblHSPDactual.Text = Convert.ToString(SPD & "pps")
+        lblHSPDactual.Text = SPD & "pps"
 
         ' Pulses in the triangle above LSPD while ramping. At SPD 1900 each ramp gives 1800 × 0.5
         ' / 2 = 450, so ConDist comes out as 1000 − (100 + 450 + 450) = 0.
         Dim StepsUp As Integer = Int(((SPD - LSPD) * (ACC / 1000)) / 2)
         Dim StepsDown As Integer = Int(((SPD - LSPD) * (DEC / 1000)) / 2)
         ConDist = Distance - (ConDistLocal + StepsDown + StepsUp)
-        lblConstantSpeedpps.Text = Convert.ToString("Constant Speed for " & ConDist & " pulses.")
+        lblConstantSpeedpps.Text = "Constant Speed for " & ConDist & " pulses."
         ' Acceleration rises over SACC, stays flat over LACC and falls over SACC, which adds AMax
         ' × (LACC + SACC) to the speed. This is therefore the peak slope that reaches SPD within
         ' the ramp time.
         If (LACC + SACC) > 0 Then AMax = (SPD - LSPD) / (LACC + SACC) Else AMax = 0
         If (LDEC + SDEC) > 0 Then DMax = (SPD - LSPD) / (LDEC + SDEC) Else DMax = 0
 
-        lblDECactual.Text = Convert.ToString(DEC & "ms")
+        lblDECactual.Text = DEC & "ms"
 
     End Sub
 
@@ -348,7 +348,7 @@ Public Class frmProfileBuilder
         FormLoading = False
     End Sub
     Private Sub txtHSPD_KeyDown(sender As Object, e As KeyEventArgs) Handles txtHSPD.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Dim localint As Integer
             localint = TestTextEntered(txtHSPD.Text, MaxPossableSpeed)
             txtHSPD.Text = localint
@@ -363,7 +363,7 @@ Public Class frmProfileBuilder
     End Sub
 
     Private Sub txtLSPD_KeyDown(sender As Object, e As KeyEventArgs) Handles txtLSPD.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Dim localint As Integer
             localint = TestTextEntered(txtLSPD.Text, MaxPossableSpeed)
             txtLSPD.Text = localint
@@ -378,7 +378,7 @@ Public Class frmProfileBuilder
     End Sub
 
     Private Sub txtACC_KeyDown(sender As Object, e As KeyEventArgs) Handles txtACC.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Dim localint As Integer
             localint = TestTextEntered(txtACC.Text, MaxACC_DEC)
             txtACC.Text = localint
@@ -393,7 +393,7 @@ Public Class frmProfileBuilder
     End Sub
 
     Private Sub txtDEC_KeyDown(sender As Object, e As KeyEventArgs) Handles txtDEC.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Dim localint As Integer
             localint = TestTextEntered(txtDEC.Text, MaxACC_DEC)
             txtDEC.Text = localint
@@ -408,7 +408,7 @@ Public Class frmProfileBuilder
     End Sub
 
     Private Sub txtJKA_KeyDown(sender As Object, e As KeyEventArgs) Handles txtJKA.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Dim localint As Integer
             localint = TestRangeofTextEntered(txtJKA.Text, 100, 0)
             txtJKA.Text = localint
@@ -423,7 +423,7 @@ Public Class frmProfileBuilder
     End Sub
 
     Private Sub txtJKD_KeyDown(sender As Object, e As KeyEventArgs) Handles txtJKD.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Dim localint As Byte
             localint = TestRangeofTextEntered(txtJKD.Text, 100, 0)
             txtJKD.Text = localint
@@ -438,7 +438,7 @@ Public Class frmProfileBuilder
     End Sub
 
     Private Sub txtDistance_KeyDown(sender As Object, e As KeyEventArgs) Handles txtDistance.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Dim localint As Integer
             localint = TestRangeofTextEntered(txtDistance.Text, MaxDistance, MinDistance)
             txtDistance.Text = localint

@@ -45,8 +45,8 @@ Public Class frmUpload
     End Sub
 
     Private Sub BackgroundWorkerUpload_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerUpload.DoWork
-        Dim comCh As String = New String(Chr(0), 63)
-        Dim comReceived As String = New String(Chr(0), 63)
+        Dim comCh As String = New String(vbNullChar, 63)
+        Dim comReceived As String = New String(vbNullChar, 63)
         Dim resp As String
         Dim comTxt As String
         Dim fileOut As String
@@ -77,7 +77,7 @@ Public Class frmUpload
             UpdateLabel(labStep, comTxt)
             resp = SendReceiveCommander(comTxt)
             ' Strips NUL padding so the file and the checks below see only text.
-            resp = resp.Replace(Chr(0), "")
+            resp = resp.Replace(vbNullChar, "")
 
             Try
                 sw.WriteLine(resp)
