@@ -23,16 +23,15 @@ Public Class frmDownloadUpdate
         Dim localVersion = My.Application.Info.Version.ToString
         Dim onlineVersion As String = ""
         Dim DownloadNews As String = ""
+        btnCancel.Enabled = False
         Try
             onlineVersion = wc.DownloadString(My.Settings.UpdateLink & "Version.txt")
             DownloadNews = wc.DownloadString(My.Settings.UpdateLink & "InfoNewUpdate.txt")
         Catch ex As WebException
-            btnCancel.Enabled = False
             Me.grpDownload.Visible = False
             MessageBox.Show(ex.Message)
             Return
         End Try
-        btnCancel.Enabled = False
         If localVersion = onlineVersion Then  'Kein Update vorhanden
 
             lblNewVersion.Visible = False
