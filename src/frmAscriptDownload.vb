@@ -109,8 +109,8 @@ L0:
                 For j = 0 To MaxRows
                     CurrentTaskBar = True
                     ' Percentage of file lines scanned. For example, 1000 lines means MaxRows 999,
-                    ' and j = 500 reports 50.
-                    BackgroundWorkerDownload.ReportProgress(j / MaxRows * 100)
+                    ' and j = 499 reports 50.
+                    BackgroundWorkerDownload.ReportProgress((j + 1) / (MaxRows + 1) * 100)
                     If AryLines(j).Trim() IsNot "" Then
                         UpdateLabel(Tasklabel, ("Line " & j) + " loaded " + AryLines(j).Trim())
                         downloadlistArray(downloadlistCount) = AryLines(j).Trim()
@@ -228,7 +228,7 @@ L0:
 
                     ' Find the flash memory boundary from where the data is to be written.
                     For i = 0 To maxLines / bytesToWrite
-                        If totalLine <= (i * bytesToWrite) Then
+                        If totalLine < (i * bytesToWrite) Then
                             flashBoundary = (i * bytesToWrite) - 1 ' This is the line no. to use for flashboundary
                             Exit For
                         End If

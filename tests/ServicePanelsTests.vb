@@ -71,10 +71,16 @@ Public Class ServicePanelsTests
             standaloneControlForm.btnUpload.PerformClick()
             Assert.That(File.ReadAllLines(folder & "UploadOut.txt").Take(3), [Is].EqualTo({"Label1:", "X1000", "END"}))
 
+            ' A one-line program is sent, and the rest of its page is cleared of the longer one.
+            File.WriteAllLines(folder & "CompileOut.txt", {"X5"})
+            Dialogs.Run(Sub() standaloneControlForm.btnDownload.PerformClick())
+            Assert.That(TestSupport.WaitFor(Function() Dialogs.Seen("DOWNLOAD SUCCESS!")), [Is].True)
+            Assert.That({TestSupport.Held("SA0"), TestSupport.Held("SA1")}, [Is].EqualTo({"X5", ""}))
+
             maxLines = 10
             Dialogs.Run(Sub() standaloneControlForm.btnClear.PerformClick())
             Assert.That(TestSupport.WaitFor(Function() Dialogs.Seen("FLASH CLEAR SUCCESS!")), [Is].True)
-            Assert.That(TestSupport.Held("SA1"), [Is].Empty)
+            Assert.That(TestSupport.Held("SA0"), [Is].Empty)
 
             ' A later download that fails is reported as failed.
             File.Delete(folder & "CompileOut.txt")
