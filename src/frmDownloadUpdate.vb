@@ -93,8 +93,9 @@ Public Class frmDownloadUpdate
         fileSize /= 1024
         ProgressBar1.Maximum = fileSize
         lblFileSize.Text = fileSize & " KB"
-        wc.DownloadFile(link, whereToSave & strFile)
-        While Not amountDownloaded = fileSize
+        wc.DownloadFileAsync(New Uri(link), whereToSave & strFile)
+        While wc.IsBusy
+            Application.DoEvents()
             Dim fi As New FileInfo(whereToSave & strFile)
             amountDownloaded = CInt(fi.Length)
             amountDownloaded /= 1024

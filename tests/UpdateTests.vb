@@ -73,6 +73,64 @@ Public Class UpdateTests
         Assert.That(Main.Enabled, [Is].True)
     End Sub
 
+    ''' <summary>
+    ''' A download that takes a while: its progress shows, and Cancel can be pressed while it
+    ''' runs and stops it.
+    ''' </summary>
+    <Test>
+    Public Sub RunningDownloadShowsProgressAndCanBeCancelled()
+        Dim slowServer As New Net.HttpListener
+        slowServer.Prefixes.Add("http://127.0.0.1:8001/")
+        slowServer.Start()
+        Dim serve As New Threading.Thread(Sub()
+                                              Try
+                                                  Do
+                                                      Dim answer As Net.HttpListenerResponse = slowServer.GetContext().Response
+                                                      Threading.ThreadPool.QueueUserWorkItem(Sub()
+                                                                                                 Try
+                                                                                                     answer.ContentLength64 = 102400
+                                                                                                     answer.OutputStream.Write(New Byte(65535) {}, 0, 65536)
+                                                                                                     Threading.Thread.Sleep(3000)
+                                                                                                     answer.OutputStream.Write(New Byte(36863) {}, 0, 36864)
+                                                                                                     answer.Close()
+                                                                                                 Catch ex As Exception
+                                                                                                 End Try
+                                                                                             End Sub)
+                                                  Loop
+                                              Catch ex As Exception
+                                              End Try
+                                          End Sub) With {.IsBackground = True}
+        serve.Start()
+        MySettings.Default.UpdateLink = "http://127.0.0.1:8000/"
+        MySettings.Default.DownloadLink = "http://127.0.0.1:8001/Update.zip"
+        Main.OnlineBol = True
+        MyProject.Forms.frmDownloadUpdate = Nothing
+        Dim update As frmDownloadUpdate = MyProject.Forms.frmDownloadUpdate
+        Dim progressShown As String = ""
+        Dim whileRunning As New Timer With {.Interval = 100}
+        AddHandler whileRunning.Tick, Sub()
+                                          If update.Visible AndAlso update.btnCancel.Enabled AndAlso update.lblFileDownload.Text = "64 KB" Then
+                                              whileRunning.Stop()
+                                              progressShown = update.lblFileDownload.Text
+                                              update.btnCancel.PerformClick()
+                                          End If
+                                      End Sub
+        TestSupport.WhenShown(update, Sub()
+                                          whileRunning.Start()
+                                          update.btnDownload.PerformClick()
+                                      End Sub)
+        Try
+            Main.btnUpdate.PerformClick()
+            Assert.That(progressShown, [Is].EqualTo("64 KB"))
+            Assert.That(New FileInfo(update.whereToSave & update.strFile).Length, [Is].LessThan(102400))
+        Finally
+            whileRunning.Stop()
+            slowServer.Close()
+            MyProject.Forms.frmExcract.Close()
+            MySettings.Default.Reset()
+        End Try
+    End Sub
+
     <Test>
     Public Sub UnreachableUpdateServerIsReported()
         Dim served As String = MySettings.Default.UpdateLink
