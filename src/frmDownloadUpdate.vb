@@ -20,7 +20,7 @@ Public Class frmDownloadUpdate
 
     Private Sub frmDownloadUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim wc As New System.Net.WebClient
-        Dim localVersion = My.Application.Info.Version.ToString
+        Dim localVersion = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & frmMain.GUILetterVersion
         Dim onlineVersion As String = ""
         Dim DownloadNews As String = ""
         btnCancel.Enabled = False

@@ -28,6 +28,30 @@ Public Class UpdateTests
         Main.OnlineBol = False
     End Sub
 
+    ''' <summary>Answers each request on 127.0.0.1:8001 on a thread of its own, until the listener is closed.</summary>
+    Private Shared Function ServeOn8001(answer As Action(Of Net.HttpListenerResponse)) As Net.HttpListener
+        Dim listener As New Net.HttpListener
+        listener.Prefixes.Add("http://127.0.0.1:8001/")
+        listener.Start()
+        Dim serve As New Threading.Thread(Sub()
+                                              Try
+                                                  Do
+                                                      Dim response As Net.HttpListenerResponse = listener.GetContext().Response
+                                                      Threading.ThreadPool.QueueUserWorkItem(Sub()
+                                                                                                 Try
+                                                                                                     answer(response)
+                                                                                                     response.Close()
+                                                                                                 Catch ex As Exception
+                                                                                                 End Try
+                                                                                             End Sub)
+                                                  Loop
+                                              Catch ex As Exception
+                                              End Try
+                                          End Sub) With {.IsBackground = True}
+        serve.Start()
+        Return listener
+    End Function
+
     Private Shared Function Served(file As String) As String
         Try
             Return New Net.WebClient().DownloadString("http://127.0.0.1:8000/" & file)
@@ -79,28 +103,12 @@ Public Class UpdateTests
     ''' </summary>
     <Test>
     Public Sub RunningDownloadShowsProgressAndCanBeCancelled()
-        Dim slowServer As New Net.HttpListener
-        slowServer.Prefixes.Add("http://127.0.0.1:8001/")
-        slowServer.Start()
-        Dim serve As New Threading.Thread(Sub()
-                                              Try
-                                                  Do
-                                                      Dim answer As Net.HttpListenerResponse = slowServer.GetContext().Response
-                                                      Threading.ThreadPool.QueueUserWorkItem(Sub()
-                                                                                                 Try
-                                                                                                     answer.ContentLength64 = 102400
-                                                                                                     answer.OutputStream.Write(New Byte(65535) {}, 0, 65536)
-                                                                                                     Threading.Thread.Sleep(3000)
-                                                                                                     answer.OutputStream.Write(New Byte(36863) {}, 0, 36864)
-                                                                                                     answer.Close()
-                                                                                                 Catch ex As Exception
-                                                                                                 End Try
-                                                                                             End Sub)
-                                                  Loop
-                                              Catch ex As Exception
-                                              End Try
-                                          End Sub) With {.IsBackground = True}
-        serve.Start()
+        Dim slowServer As Net.HttpListener = ServeOn8001(Sub(answer)
+                                                             answer.ContentLength64 = 102400
+                                                             answer.OutputStream.Write(New Byte(65535) {}, 0, 65536)
+                                                             Threading.Thread.Sleep(3000)
+                                                             answer.OutputStream.Write(New Byte(36863) {}, 0, 36864)
+                                                         End Sub)
         MySettings.Default.UpdateLink = "http://127.0.0.1:8000/"
         MySettings.Default.DownloadLink = "http://127.0.0.1:8001/Update.zip"
         Main.OnlineBol = True
@@ -127,6 +135,28 @@ Public Class UpdateTests
             whileRunning.Stop()
             slowServer.Close()
             MyProject.Forms.frmExcract.Close()
+            MySettings.Default.Reset()
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub CurrentVersionOnTheServerShowsAsUpToDate()
+        Dim version As Version = Main.GetType().Assembly.GetName().Version
+        Dim current As Byte() = Text.Encoding.ASCII.GetBytes(version.Major & "." & version.Minor & Main.GUILetterVersion)
+        Dim server As Net.HttpListener = ServeOn8001(Sub(answer) answer.OutputStream.Write(current, 0, current.Length))
+        MySettings.Default.UpdateLink = "http://127.0.0.1:8001/"
+        Main.OnlineBol = True
+        Dim update As frmDownloadUpdate = MyProject.Forms.frmDownloadUpdate
+        Dim upToDate As Boolean
+        TestSupport.WhenShown(update, Sub()
+                                          upToDate = update.lblUpToDate.Visible
+                                          update.Close()
+                                      End Sub)
+        Try
+            Main.btnUpdate.PerformClick()
+            Assert.That(upToDate, [Is].True)
+        Finally
+            server.Close()
             MySettings.Default.Reset()
         End Try
     End Sub
